@@ -12,7 +12,7 @@ Partial Public Class CustomerWizzard
 	''' for all five, 15 without cuPar, 13 for oldAc+newSt+newEl, 9 for oldAc+newEl, 1 for oldAc
 	''' alone, and 0.
 	''' </summary>
-	Public Sub SetaP()
+	Public Shared Sub SetaP()
 		' Slots 0 and 1 leave out both newAc and cuPar, so they do not move when only those two
 		' change.
 		ap(0) = oldAc + newSt + newEl

@@ -36,18 +36,18 @@ Partial Public Class CustomerWizzard
     ''' <summary>
     ''' Holds 301 bytes, indexed 0 to 300, one element fewer than pL.
     ''' </summary>
-    Dim ap(300) As Byte
+    Friend Shared ap(300) As Byte
     ''' <summary>
     ''' Each flag is a distinct single bit (1, 2, 4, 8, 16), so any set of them can be combined with
     ''' Or and tested with And. All five together give 31, which still fits in a Byte. A further
     ''' flag has to take the next free bit, 32. These are Dim fields rather than constants, so
     ''' assigning one a value that overlaps another bit would break the combining.
     ''' </summary>
-    Dim oldAc As Byte = 1
-    Dim newAc As Byte = 2
-    Dim newSt As Byte = 4
-    Dim newEl As Byte = 8
-    Dim cuPar As Byte = 16
+    Shared oldAc As Byte = 1
+    Shared newAc As Byte = 2
+    Shared newSt As Byte = 4
+    Shared newEl As Byte = 8
+    Shared cuPar As Byte = 16
     ''' <summary>
     ''' Both are 0 until code sets them.
     ''' </summary>

@@ -87,7 +87,7 @@ Namespace Smart_VB_Main
 
         End Function
 
-        Public Function SetParameterToForm(ByVal Feld As System.Windows.Forms.Control, ByRef SetToValue) As Object
+        Public Function SetParameterToForm(ByVal Feld As System.Windows.Forms.Control, ByRef SetToValue As Object) As Object
             'Läd einen Integerwert Parameter in ein Formularfeld
 
             Dim TempArr As New ArrayList
@@ -133,6 +133,41 @@ Namespace Smart_VB_Main
             ' Always returns 0.
             Return 0
 
+        End Function
+
+        ''' <summary>
+        ''' Die Zugriffsmasken ap() stehen einmal in CustomerWizzard.SetaP (gleiche oldAc..cuPar);
+        ''' Main übernimmt sie von dort.
+        ''' </summary>
+        Public Sub SetaP()
+            CustomerWizzard.SetaP()
+            CustomerWizzard.ap.CopyTo(ap, 0)
+        End Sub
+
+        ''' <summary>
+        ''' Smartcode ab Firmware_Smartcodes: drei Worte p97/p98/p99, an die Identität gebunden.
+        ''' Die Ableitung des Geräts steht nicht im Code; angenommen ist, was die Namen sagen:
+        ''' Code = PageCount * Divisor + Rest, der Divisor (1..65535) aus der Identität
+        ''' (ElCode 29/30, ElSerie 48/49/58/59) gebildet. SmartcodeOld macht das rückgängig.
+        ''' </summary>
+        Public Sub SmartcodeNew(ByVal CodeLow As Integer, ByVal CodeHigh As Integer, ByVal ElCodeL As Integer, ByVal ElCodeH As Integer, ByVal ElSerie1 As Integer, ByVal ElSerie2 As Integer, ByVal ElSerie3 As Integer, ByVal ElSerie4 As Integer, ByRef Divisor As Integer, ByRef Rest As Integer, ByRef PageCount As Integer)
+            Dim Code As Long = CLng(CodeLow) + CLng(CodeHigh) * 65536
+            Divisor = SmartcodeDivisor(ElCodeL, ElCodeH, ElSerie1, ElSerie2, ElSerie3, ElSerie4)
+            Rest = CInt(Code Mod Divisor)
+            PageCount = CInt(Code \ Divisor)
+        End Sub
+
+        ''' <summary>
+        ''' Gibt den Smartcode in der alten Form zurück: Low-Byte (p98) und High-Byte (p99).
+        ''' </summary>
+        Public Sub SmartcodeOld(ByVal Divisor As Integer, ByVal Rest As Integer, ByVal PageCount As Integer, ByVal ElCodeL As Integer, ByVal ElCodeH As Integer, ByVal ElSerie1 As Integer, ByVal ElSerie2 As Integer, ByVal ElSerie3 As Integer, ByVal ElSerie4 As Integer, ByRef CodeLowByte As Integer, ByRef CodeHighByte As Integer)
+            Dim Code As Long = CLng(PageCount) * Divisor + Rest
+            CodeLowByte = CInt(Code Mod 256)
+            CodeHighByte = CInt((Code \ 256) Mod 256)
+        End Sub
+
+        Private Function SmartcodeDivisor(ByVal ElCodeL As Integer, ByVal ElCodeH As Integer, ByVal ElSerie1 As Integer, ByVal ElSerie2 As Integer, ByVal ElSerie3 As Integer, ByVal ElSerie4 As Integer) As Integer
+            Return ((ElCodeL Xor ElCodeH Xor ElSerie1 Xor ElSerie2 Xor ElSerie3 Xor ElSerie4) And &HFFFF) Mod 65535 + 1
         End Function
 
     End Class

@@ -11,7 +11,7 @@ Partial Public Class Main
         Dim mlang As New System.Resources.ResourceManager(GetType(Dictionary))
         Try
             ' CreateText replaces any existing file, so a key not written on every call is lost.
-            inifile = System.IO.File.CreateText(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\SMART.INI")
+            inifile = System.IO.File.CreateText(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\smart.ini")
             inifile.WriteLine("sPath=" & myStandardPath)
             inifile.WriteLine("COM=" & myCOM)
             inifile.WriteLine("CommSpeed=" & Format(myCommSpeed, "0"))

@@ -1,6 +1,4 @@
 Imports System.IO.File
-Imports System.IO.FileMode
-Imports System.IO.FileAttributes
 Imports Microsoft.Win32
 Imports System.Resources
 Imports System.Threading
@@ -301,7 +299,7 @@ Partial Public Class Main
                 r = .Bounds
 
                 ' Fill width scales with intProgress: a 200-pixel panel at 50 gets 100 pixels.
-                g.FillRectangle(Brushes.Navy, r.X, r.Y, r.Width * intProgress / 100, r.Height)
+                g.FillRectangle(Brushes.Navy, r.X, r.Y, CInt(r.Width * intProgress / 100), r.Height)
             End If
         End With
     End Sub

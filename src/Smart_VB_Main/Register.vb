@@ -27,7 +27,7 @@ Public Class Register
     Private Sub Register_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Beschriftung()
         ' The box is read-only, so the code the user sends is the one computed here.
-        Me.fmSoftwareCode.Text = Main.GetMainBoardID()
+        Me.fmSoftwareCode.Text = Main.GetMainBoardID(0, 0, 0, 0, 0, 0, 0, 0)
     End Sub
 
     Private Sub fmOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmOK.Click

@@ -1,5 +1,5 @@
 Namespace Smart_VB_Main
-Partial Class Smart
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class Smart
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents fmTable1 As System.Windows.Forms.TableLayoutPanel

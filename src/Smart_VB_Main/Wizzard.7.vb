@@ -114,6 +114,60 @@ Partial Public Class Wizzard
 #Region "Auto Generated Code"
 #End Region
 
+    ''' <summary>
+    ''' Füllt die Projekttabelle PN für fmProjekt/fmProjektSub: PN(i, 0) das Projekt i, PN(i, j)
+    ''' seine Untereinträge. Der Code nennt keine Projekte, daher nur Nummern (0..9, 1..9).
+    ''' </summary>
+    Private Sub SetPP()
+        Dim i, j As Integer
+        For i = 0 To 9
+            PN(i, 0) = CStr(i)
+            For j = 1 To 9
+                PN(i, j) = CStr(j)
+            Next j
+        Next i
+    End Sub
+
+    ''' <summary>
+    ''' Springt wie MaxautoWizzard.IRDAGotoMenu in das Menü "S4" bzw. "S2": (2,2), Abfrage, (3,n),
+    ''' Abfrage; Ergebnis in StateS4Set bzw. StateS2Set.
+    ''' </summary>
+    Private Sub IRDAGotoMenu(ByVal Menu As String)
+        Dim State As Label = IIf(Menu = "S4", StateS4Set, StateS2Set)
+        If IRDAMenuStep(2, 2) AndAlso IRDAMenuStep(3, CInt(Mid(Menu, 2))) Then
+            State.Text = "In das Menü " & Menu & " gesprungen OK"
+            State.ForeColor = Color.Blue
+        Else
+            State.Text = "Error"
+            State.ForeColor = Color.Red
+            Beep()
+        End If
+    End Sub
+
+    Private Function IRDAMenuStep(ByVal Nr As Integer, ByVal Value As Integer) As Boolean
+        Dim i As Integer = 0
+        Dim EndFound As Integer = 0
+        Main.IRDACommandSetSplitted(Nr, Value)
+        Do While EndFound <> 1 And i <> 5
+            EndFound = Main.IRDACommandSetSplitted(1, EndFound)
+            i += 1
+        Loop
+        Return i <> 5
+    End Function
+
+    ''' <summary>
+    ''' Setzt fmcb01..fmcb16 aus den Bits von fmSmartcodeLow (fmcb01 = 0x0001 ... fmcb16 = 0x8000).
+    ''' </summary>
+    Public Sub SmartcodeValuechange()
+        Dim cb() As CheckBox = {fmcb01, fmcb02, fmcb03, fmcb04, fmcb05, fmcb06, fmcb07, fmcb08, fmcb09, fmcb10, fmcb11, fmcb12, fmcb13, fmcb14, fmcb15, fmcb16}
+        Dim i As Integer
+        SmartCodeUpdate = 1
+        For i = 0 To 15
+            cb(i).Checked = (CInt(Val(fmSmartcodeLow.Text)) And (1 << i)) <> 0
+        Next i
+        SmartCodeUpdate = 0
+    End Sub
+
 
 End Class
 End Namespace

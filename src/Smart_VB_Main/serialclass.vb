@@ -182,7 +182,7 @@ Public Class serialClass
         m(7) = CByte(k)
 
         While i < 3
-            ComPort.ReadExisting()
+            ComPort.DiscardInBuffer()
             ComPort.Write(m, 0, 8)
             Try
                 k = ComPort.Read(m, 0, 8)
@@ -214,7 +214,7 @@ Public Class serialClass
                     Next
                 End Try
             Catch ex As Exception
-                ComPort.ReadExisting()
+                ComPort.DiscardInBuffer()
             End Try
             frametest.command = 0
             frametest.id = 0
@@ -263,7 +263,7 @@ Public Class serialClass
         While i < 3
 
             Try
-                ComPort.ReadExisting()
+                ComPort.DiscardInBuffer()
                 ComPort.Write(command, 0, 11)
                 k = ComPort.Read(command, 0, 11)
                 While k < 11
@@ -271,7 +271,7 @@ Public Class serialClass
                 End While
 
             Catch ex As Exception
-                ComPort.ReadExisting()
+                ComPort.DiscardInBuffer()
                 ' A timeout ends the retries at once with NoAnswer instead of trying the command-0
                 ' exchange.
                 retVal = errorCodes.NoAnswer
@@ -551,7 +551,7 @@ Public Class serialClass
         If Not ComPort.IsOpen Then Return errorCodes.Err
         ' Stale bytes are discarded first so that an earlier late reply is not taken as the answer
         ' to this request.
-        ComPort.ReadExisting()
+        ComPort.DiscardInBuffer()
 
         'Kommandogröße überprüfen
         If frame.command < 0 Or frame.command > 255 Then Return errorCodes.WrongCommand
@@ -666,7 +666,7 @@ Public Class serialClass
                 End While
 
             Catch ex As Exception
-                ComPort.ReadExisting()
+                ComPort.DiscardInBuffer()
                 Return errorCodes.NoAnswer
             End Try
 

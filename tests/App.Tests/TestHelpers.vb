@@ -1,0 +1,63 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Legt für jeden Test ein eigenes LocalApplicationData (XDG_DATA_HOME) mit smart.ini an und
+''' macht Main so, wie das Programm es tut: über die Standardinstanz My.Forms.Main. Ein Timer
+''' beantwortet modale Meldungen (MsgBox) und reicht andere modale Fenster an OnDialog weiter.
+''' </summary>
+Public Module TestHelpers
+    Public Messages As New List(Of String)
+    Public MessageAnswer As DialogResult = DialogResult.OK
+    Public OnDialog As Action(Of Form)
+    Private WithEvents Watch As Timer
+
+    Public Function SettingsFile() As String
+        Return Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\smart.ini"
+    End Function
+
+    Public Function StartMain(ByVal ParamArray IniLines() As String) As Main
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "apptest-" & Guid.NewGuid().ToString("N"), "data")
+        Directory.CreateDirectory(dir)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", dir)
+        File.WriteAllLines(SettingsFile(), IniLines)
+        Messages.Clear()
+        MessageAnswer = DialogResult.OK
+        OnDialog = Nothing
+        Watch = New Timer With {.Interval = 100}
+        Watch.Start()
+        My.MyProject.Forms.Main = Nothing
+        Dim m As Main = My.MyProject.Forms.Main
+        m.Show()
+        Application.DoEvents()
+        ' Unter dem Testhost hält Command() dessen Argumente: Main_Load meldet sie als Datei.
+        Messages.Clear()
+        Return m
+    End Function
+
+    Public Sub StopMain()
+        MessageAnswer = DialogResult.Yes
+        My.MyProject.Forms.Main = Nothing
+        Watch.Stop()
+    End Sub
+
+    Public Sub Wait(ByVal Milliseconds As Integer, Optional ByVal Until As Func(Of Boolean) = Nothing)
+        Dim t As DateTime = DateTime.Now.AddMilliseconds(Milliseconds)
+        Do While DateTime.Now < t AndAlso (Until Is Nothing OrElse Not Until())
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = MessageAnswer
+                Exit For
+            ElseIf f.Modal AndAlso OnDialog IsNot Nothing Then
+                OnDialog(f)
+                Exit For
+            End If
+        Next
+    End Sub
+End Module

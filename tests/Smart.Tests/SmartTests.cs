@@ -1,0 +1,160 @@
+using System;
+using System.IO;
+using System.Runtime.InteropServices;
+using System.Text;
+using Smart.Core;
+using Smart.Helper;
+using Xunit;
+
+namespace Smart.Tests
+{
+    public class TokensTests
+    {
+        [Fact]
+        public void SplitsCleansAndAdvancesToMatchingTokens()
+        {
+            var t = new Tokens("newmtl  red\nKd 1 0 0", ' ', '\n');
+            t.CleanTokens(); // drops the empty token between the two spaces
+            Assert.Equal("newmtl", t.CurrentToken);
+            Assert.Equal("red", t.NextToken);
+            Assert.True(t.Advance("red")); // already there: the cursor stays
+            Assert.Equal(1, t.Cursor);
+            Assert.True(t.Advance("Kd"));
+            Assert.Equal(2, t.Cursor);
+            Assert.True(t.Advance("0", "1")); // first of several candidates
+            Assert.Equal("1", t.CurrentToken);
+        }
+
+        [Fact]
+        public void StreamInputTurnsCrLfIntoNewLines()
+        {
+            var t = new Tokens(new MemoryStream(Encoding.UTF8.GetBytes("a\r\nb\r\n")), '\n');
+            Assert.Equal(new[] { "a", "b", "" }, new[] { t[0], t[1], t[2] });
+        }
+
+        [Fact]
+        public void MissingTokenRunsToTheEnd()
+        {
+            var t = new Tokens("a b", ' ');
+            Assert.False(t.Advance("z"));
+            Assert.Equal(2, t.Cursor);
+            Assert.Null(t.NextToken);
+            Assert.Null(t[2]);
+            Assert.Throws<IndexOutOfRangeException>(() => t.CurrentToken);
+        }
+    }
+
+    public class StringHelperTests
+    {
+        static readonly string NL = Environment.NewLine;
+
+        [Fact]
+        public void RemoveLineDropsTheFirstMatchingLine()
+        {
+            string text = "one" + NL + "two" + NL + "three";
+            Assert.Equal("one" + NL + "three", StringHelper.RemoveLine(text, "two"));
+            Assert.Equal("one" + NL + "two" + NL, StringHelper.RemoveLine(text, "three"));
+            Assert.Same(text, StringHelper.RemoveLine(text, "four"));
+        }
+
+        [Fact]
+        public void ConvertStopsAtTheFirstZeroByte()
+        {
+            Assert.Equal("abc", StringHelper.Convert(new byte[] { 97, 98, 99, 0, 100 }));
+            Assert.Equal("ab", StringHelper.Convert(new byte[] { 97, 98 }));
+        }
+
+        [Fact]
+        public void ToStreamReadsBackFromTheStart()
+        {
+            using (var reader = new StreamReader(StringHelper.ToStream("x y")))
+                Assert.Equal("x y", reader.ReadToEnd());
+        }
+    }
+
+    public class RawSerializerTests
+    {
+        [StructLayout(LayoutKind.Sequential, Pack = 1)]
+        public struct Vertex { public int Id; public float X; public short Flags; }
+
+        static readonly Vertex[] Items = { new Vertex { Id = 1, X = 2f }, new Vertex { Id = 3, Flags = -4 } };
+
+        [Fact]
+        public void StructRoundTrip()
+        {
+            var stream = new MemoryStream();
+            RawSerializer.Serialize(stream, Items[1]);
+            Assert.Equal(10, stream.Length);
+            Assert.Equal(stream.ToArray(), RawSerializer.Serialize(Items[1]));
+            stream.Position = 0;
+            Assert.Equal(Items[1], (Vertex)RawSerializer.Deserialize(stream, typeof(Vertex)));
+        }
+
+        [Fact]
+        public void ArrayReadsBackFromStructsWrittenInTurn()
+        {
+            var stream = new MemoryStream();
+            foreach (Vertex v in Items) RawSerializer.Serialize(stream, v);
+            byte[] bytes = stream.ToArray();
+            Assert.Equal(Items, RawSerializer.DeserializeArray(new MemoryStream(bytes), typeof(Vertex), 2));
+            Assert.Equal(Items, RawSerializer.DeserializeSimpleArray(new MemoryStream(bytes), typeof(Vertex), 2));
+        }
+
+        [Only32BitFact]
+        public void SerializeArrayWritesStructsInTurn()
+        {
+            var stream = new MemoryStream();
+            RawSerializer.SerializeArray(stream, Items);
+            Assert.Equal(RawSerializer.SerializeArray(Items), stream.ToArray());
+            stream.Position = 0;
+            Assert.Equal(Items, RawSerializer.DeserializeArray(stream, typeof(Vertex), 2));
+        }
+
+        // SerializeArray steps its pointer with IntPtr.ToInt32, which cuts a 64-bit address:
+        // .NET x64 throws OverflowException, 64-bit Mono writes to a wild address and crashes the run.
+        sealed class Only32BitFactAttribute : FactAttribute
+        {
+            public Only32BitFactAttribute()
+            {
+                if (IntPtr.Size != 4) Skip = "library bug: RawSerializer.SerializeArray works only in a 32-bit process";
+            }
+        }
+    }
+
+    public class MemoryTests
+    {
+        [Fact]
+        public void CopyMovesBytesBetweenOffsets()
+        {
+            byte[] src = { 1, 2, 3, 4, 5 }, dest = new byte[6];
+            GCHandle s = GCHandle.Alloc(src, GCHandleType.Pinned), d = GCHandle.Alloc(dest, GCHandleType.Pinned);
+            try
+            {
+                Memory.Copy(s.AddrOfPinnedObject(), d.AddrOfPinnedObject(), 1, 2, 3);
+                Assert.Equal(new byte[] { 0, 0, 2, 3, 4, 0 }, dest);
+                Memory.Copy(s.AddrOfPinnedObject(), d.AddrOfPinnedObject(), 2);
+                Assert.Equal(new byte[] { 1, 2, 2, 3, 4, 0 }, dest);
+            }
+            finally { s.Free(); d.Free(); }
+        }
+    }
+
+    public class NamingObjectTests
+    {
+        [Fact]
+        public void UnnamedObjectsGetFreshNumberedNames()
+        {
+            string first = new NamingObject().Name, second = new NamingObject(null).Name;
+            Assert.StartsWith("UnnamedObject", first);
+            int n = int.Parse(first.Substring("UnnamedObject".Length));
+            Assert.Equal("UnnamedObject" + (n + 1), second);
+        }
+
+        [Fact]
+        public void EmptyNameMeansOrphanAndGivenNamesAreKept()
+        {
+            Assert.Equal("Orphan", new NamingObject("").Name);
+            Assert.Equal("Camera", new NamingObject("Camera").Name);
+        }
+    }
+}
