@@ -526,6 +526,7 @@ ERROR2_1_LOAD_SCHALT:
         ' to a checkKomm step so the next tick retries.
         fmTranferWizzard.fmTimerStatus.Text = "2.1-checkKomm"
         fmTranferWizzard.lbCW21Text6.Text = ""
+        Exit Sub
 		'Maincase ERROR2_2_LOAD_PANEL
 ERROR2_2_LOAD_PANEL: 
         fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"

@@ -61,3 +61,41 @@ Public Module TestHelpers
         Next
     End Sub
 End Module
+
+''' <summary>
+''' Startet den Stand-in-Antrieb (stubs/actuator/start.sh) auf einem eigenen pty mit dem
+''' gegebenen Startzustand; OutFile hält danach seinen Zustand nach jeder Änderung.
+''' </summary>
+Public Class Actuator
+    Implements IDisposable
+    Public ReadOnly Port As String
+    Public ReadOnly OutFile As String
+    Private ReadOnly Proc As Process
+
+    Public Sub New(ByVal ParamArray StateLines() As String)
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "act-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Port = dir & "/tty"
+        OutFile = dir & "/out.state"
+        File.WriteAllLines(dir & "/in.state", StateLines)
+        Dim root As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(root, "stubs"))
+            root = Path.GetDirectoryName(root.TrimEnd("/"c))
+        Loop
+        Proc = Process.Start(New ProcessStartInfo("bash", String.Join(" ", Path.Combine(root, "stubs/actuator/start.sh"), Port, dir & "/in.state", OutFile)) With {.UseShellExecute = False})
+        Wait(60000, Function() File.Exists(Port) AndAlso File.Exists(OutFile))
+    End Sub
+
+    Public Function Parameter(ByVal Number As Integer) As Integer
+        For Each line As String In File.ReadAllLines(OutFile)
+            Dim p() As String = line.Split(":"c)
+            If p.Length = 2 AndAlso p(0).Trim() = CStr(Number) Then Return CInt(Val(p(1)))
+        Next
+        Return 0
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Proc.HasExited Then Proc.Kill()
+        Proc.WaitForExit()
+    End Sub
+End Class
