@@ -19,6 +19,7 @@ Public Module TestHelpers
         Dim dir As String = Path.Combine(Path.GetTempPath(), "apptest-" & Guid.NewGuid().ToString("N"), "data")
         Directory.CreateDirectory(dir)
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", dir)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", dir & "-config")
         File.WriteAllLines(SettingsFile(), IniLines)
         Messages.Clear()
         MessageAnswer = DialogResult.OK
@@ -34,9 +35,16 @@ Public Module TestHelpers
         Return m
     End Function
 
+    Public Function Child(Of T As Form)(ByVal m As Main) As T
+        Return CType(Array.Find(m.MdiChildren, Function(f) TypeOf f Is T), T)
+    End Function
+
     Public Sub StopMain()
         MessageAnswer = DialogResult.Yes
         My.MyProject.Forms.Main = Nothing
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            f.Dispose()
+        Next
         Watch.Stop()
     End Sub
 
