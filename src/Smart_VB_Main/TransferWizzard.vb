@@ -101,5 +101,15 @@ Namespace Smart_VB_Main
 			' Clears the designer default "TextBox1" so no error text is present at start.
 			fmIrdaError.Text = ""
 		End Sub
+		
+		''' <summary>
+		''' Main zeigt denselben Assistenten mehrmals und wählt die Seite vor ShowDialog. Mono blendet
+		''' dabei die vorige Seite nicht aus, daher bleibt beim Anzeigen nur die gewählte sichtbar.
+		''' </summary>
+		Private Sub TransferWizzard_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+			For Each Page As TabPage In TabControl1.TabPages
+				CType(Page, Control).Visible = Page Is TabControl1.SelectedTab
+			Next
+		End Sub
 	End Class
 End Namespace

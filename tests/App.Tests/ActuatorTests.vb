@@ -32,12 +32,16 @@ Public Class ActuatorTests
             Try
                 m.mLoadParameter.PerformClick()
                 Child(Of Smart)(m).fmPotiSinn.Value = 1
+                Dim pagesShown As Integer
                 OnDialog = Sub(f)
                                Dim tw As TransferWizzard = TryCast(f, TransferWizzard)
-                               If tw IsNot Nothing AndAlso tw.bCW22Save.Visible Then tw.bCW22Save.PerformClick()
+                               pagesShown = tw.TabControl1.TabPages.Cast(Of Control)().Count(Function(p) p.Visible)
+                               If tw.bCW22Save.Visible Then tw.bCW22Save.PerformClick()
                            End Sub
                 m.mSafeParameter.PerformClick()
                 Assert.Equal(1, act.Parameter(11))
+                ' Nach dem Laden zeigt derselbe Assistent nur noch die Seite zum Übertragen.
+                Assert.Equal(1, pagesShown)
                 Assert.Empty(Messages)
             Finally
                 StopMain()
