@@ -181,6 +181,11 @@ Partial Public Class CustomerWizzard
         End If
     End Sub
 
+    ' Assistent beenden (Seiten Start, 3.1, 3.2 und 5); CustomerWizzard_Closing räumt auf.
+    Private Sub bCW1Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW1Exit.Click, bCW31Exit.Click, bCW32Exit.Click, bCW5Exit.Click
+        Me.Close()
+    End Sub
+
 #End Region
 
 #Region " 2.1 Eingaben Ablegen "
@@ -296,6 +301,37 @@ Partial Public Class CustomerWizzard
         TabControl1.SelectedTab = Start
     End Sub
 
+    Private Sub bCW32New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW32New.Click
+        fmTimerStatus.Text = ""
+        fmCW22OK1.Visible = False
+        fmCW22OK2.Visible = False
+        fmCW22OK3.Visible = False
+        fmCW22OK4.Visible = False
+        fmCW22OK5.Visible = False
+        fmCW22OK6.Visible = False
+        fmCW22Error1.Visible = False
+        lbCW22Text2.Text = ""
+        lbCW22Text7.Text = ""
+        fmCW22File.Text = ""
+        TabControl1.SelectedTab = Start
+    End Sub
+
+    Private Sub bCW5New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW5New.Click
+        fmTimerStatus.Text = ""
+        fmCW4OK1.Visible = False
+        fmCW4OK2.Visible = False
+        fmCW4OK3.Visible = False
+        fmCW4OK4.Visible = False
+        fmCW4OK5.Visible = False
+        fmCW4OK6.Visible = False
+        fmCW4Error1.Visible = False
+        lbCW4Text5.Text = ""
+        lbCW4Text9.Text = ""
+        lbCW5Text2.Text = ""
+        fmCW4Smartcode.Text = ""
+        TabControl1.SelectedTab = Start
+    End Sub
+
 #End Region
 
     ''' <summary>
@@ -319,6 +355,21 @@ Partial Public Class CustomerWizzard
         Else
             bCW21Save.Enabled = False
             fmCW21OK5.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ein neuer Dateiname verwirft die geladene Datei; auf Seite 2.2 lädt der Timer dann die neue
+    ''' (2.2-openFile). Während des Überspielens (Zurück gesperrt) bleibt alles, wie es ist.
+    ''' </summary>
+    Private Sub fmCW22File_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmCW22File.TextChanged
+        If bCW22Back.Enabled = True Then
+            fmCW22OK1.Visible = False
+            fmCW22OK6.Visible = False
+            fmCW22Error1.Visible = False
+            lbCW22Text2.Text = ""
+            bCW22Save.Enabled = False
+            If TabControl1.SelectedTab Is TP22 Then fmTimerStatus.Text = "2.2-openFile"
         End If
     End Sub
 

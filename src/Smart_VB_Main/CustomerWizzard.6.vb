@@ -53,6 +53,62 @@ Partial Public Class CustomerWizzard
 
   End Sub
 
+  Private Sub bCW22Abort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW22Abort.Click
+    ' Wie bCW21Abort: der Timer (2.2-Save) sieht den gesperrten Knopf und bricht ab.
+    bCW22Abort.Enabled = False
+  End Sub
+
+  '*************************************************************************************************
+  ' Smartcode (Seite 4)
+  '*************************************************************************************************
+  Private Sub bCW4Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW4Back.Click
+    Main.IRDAComPortClose()
+    fmTimerStatus.Text = ""
+    fmCW4OK1.Visible = False
+    fmCW4OK2.Visible = False
+    fmCW4OK3.Visible = False
+    fmCW4OK4.Visible = False
+    fmCW4OK5.Visible = False
+    fmCW4OK6.Visible = False
+    fmCW4Error1.Visible = False
+    TabControl1.SelectedTab = Start
+    lbCW4Text5.Text = ""
+    lbCW4Text9.Text = ""
+  End Sub
+
+  Private Sub bCW4Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW4Save.Click
+    ' Das Überspielen selbst macht der Timer im Zustand 4-Save (Parameter 97-99, Merkmale lesen).
+    lbCW4Text9.Text = ""
+    fmTimerStatus.Text = "4-Save"
+  End Sub
+
+  '*************************************************************************************************
+  ' Schalter (GMR) kalibrieren (Seite 6)
+  '*************************************************************************************************
+  Private Sub bCW6Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW6Back.Click
+    Main.IRDAComPortClose()
+    fmTimerStatus.Text = ""
+    fmCW6OK1.Visible = False
+    fmCW6OK2.Visible = False
+    fmCW6OK3.Visible = False
+    TabControl1.SelectedTab = Start
+    lbCW6Text5.Text = ""
+    lbCW6Text6.Visible = False
+  End Sub
+
+  Private Sub bCW6Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bCW6Save.Click
+    ' Befehl 13 mit 0,0 wie Wizzard.lbCalibGMR_Click; bei Fehler wie 6-OK zurück nach 6-checkKomm.
+    If Main.IRDACommandSetSplitted(0, 0) <> IRDAOK Then
+      fmIrdaError.Text = Main.IRDAErrorNumber()
+      fmTimerStatus.Text = "6-checkKomm"
+      fmCW6OK3.Visible = False
+      bCW6Save.Enabled = False
+      lbCW6Text6.Visible = False
+    Else
+      lbCW6Text6.Visible = True
+    End If
+  End Sub
+
 
   '*************************************************************************************************
   ' Controls
