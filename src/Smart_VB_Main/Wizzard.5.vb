@@ -38,7 +38,7 @@ Partial Public Class Wizzard
             StateSRG20mAKorr2.ForeColor = Color.Blue
             Exit Sub
         End If
-        If TimerType = 3 Then
+        If TimerType = 3 Or TimerType = 4 Then
             'Lesen aller Parameter
             '*********************
             If lbAbort.Enabled = False Then GoTo Err
@@ -57,7 +57,7 @@ Partial Public Class Wizzard
                 WizzardTimer1.Enabled = False
                 lbAbort.Visible = False
                 Panel4.Width = 0
-                SaveToDiskAsDialog()
+                If TimerType = 4 Then PrintParameterList() Else SaveToDiskAsDialog()
                 Exit Sub
             End If
             If Main.IRDAReadParameter(TimerCount, pL(TimerCount)) <> IRDAOK Then
