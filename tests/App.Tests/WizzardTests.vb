@@ -6,7 +6,7 @@ Public Class WizzardTests
     ''' Öffnet den Wizzard wie Main.MenuItem3_Click (ShowDialog) und führt Job einmal darin aus.
     ''' </summary>
     Private Shared Function Run(ByVal Port As String, ByVal Job As Action(Of Wizzard)) As Wizzard
-        Dim m As Main = StartMain("COM=" & Port, "showWizzard=0")
+        StartMain("COM=" & Port, "showWizzard=0")
         Dim w As New Wizzard
         Dim failure As Exception = Nothing
         Try
