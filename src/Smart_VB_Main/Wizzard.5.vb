@@ -38,7 +38,7 @@ Partial Public Class Wizzard
             StateSRG20mAKorr2.ForeColor = Color.Blue
             Exit Sub
         End If
-        If TimerType = 3 Then
+        If TimerType = 3 Or TimerType = 4 Then
             'Lesen aller Parameter
             '*********************
             If lbAbort.Enabled = False Then GoTo Err
@@ -57,7 +57,7 @@ Partial Public Class Wizzard
                 WizzardTimer1.Enabled = False
                 lbAbort.Visible = False
                 Panel4.Width = 0
-                SaveToDiskAsDialog()
+                If TimerType = 4 Then PrintParameterList() Else SaveToDiskAsDialog()
                 Exit Sub
             End If
             If Main.IRDAReadParameter(TimerCount, pL(TimerCount)) <> IRDAOK Then
@@ -455,7 +455,7 @@ Err:
     Private Sub fmDrehmoKalibRechts_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmDrehmoKalibRechts.ValueChanged
         ' Example: 1.25 sets 125. A value outside the TrackBar's Minimum to Maximum throws
         ' ArgumentOutOfRangeException.
-        TrackBar2.Value = fmDrehmoKalibRechts.Text * 100
+        TrackBar2.Value = fmDrehmoKalibRechts.Value * 100
     End Sub
 End Class
 End Namespace
