@@ -100,18 +100,18 @@ Partial Public Class Smart
 	'Smartcodes
 	'#############################################################################################################
 
-	Private Sub fmSmartcodeLow_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub fmSmartcodeLow_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles fmSmartcodeLow.Leave
         ' Both Leave handlers pass the same pair, low first and high second, whichever field was
         ' left.
         SmartcodeChange(fmSmartcodeLow.Text, fmSmartcodeHigh.Text)
     End Sub
-	Private Sub fmSmartcodeHigh_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub fmSmartcodeHigh_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles fmSmartcodeHigh.Leave
         SmartcodeChange(fmSmartcodeLow.Text, fmSmartcodeHigh.Text)
 	End Sub
 #End Region
 
 #Region "Form Handling"
-	Private Sub Smart_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Smart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 	End Sub
 	''' <summary>
 	''' Opens the characteristics editor on a copy of the 44 curve points V00..V43 and the path. The
@@ -263,7 +263,7 @@ Partial Public Class Smart
 	''' These paired fields mirror each other: leaving one copies its text into the other, so the
 	''' field left last wins.
 	''' </summary>
-	Private Sub fmPotiSinn_Leave(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub fmPotiSinn_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPotiSinn.Leave
 		fmPotiSinn2.Text = fmPotiSinn.Text
 	End Sub
 
@@ -271,26 +271,26 @@ Partial Public Class Smart
 		fmPotiSinn.Text = fmPotiSinn2.Text
 	End Sub
 
-	Private Sub fmPIDPer1_Leave(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub fmPIDPer1_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPIDPer1.Leave
 		fmPIDPer2.Text = fmPIDPer1.Text
 	End Sub
 
-	Private Sub fmPIDPer2_Leave(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub fmPIDPer2_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPIDPer2.Leave
 		fmPIDPer1.Text = fmPIDPer2.Text
 	End Sub
 
-	Private Sub fmPIDMinImp1_Leave(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub fmPIDMinImp1_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPIDMinImp1.Leave
 		fmPIDMinImp2.Text = fmPIDMinImp1.Text
 	End Sub
 
-	Private Sub fmPIDMinImp2_Leave(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub fmPIDMinImp2_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPIDMinImp2.Leave
         fmPIDMinImp1.Text = fmPIDMinImp2.Text
     End Sub
 
     ''' <summary>
     ''' This copy runs one way only; nothing here copies fmSRG20mAKorr2 back.
     ''' </summary>
-    Private Sub fmSRG20mAKorr_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmSRG20mAKorr_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmSRG20mAKorr.Leave
         fmSRG20mAKorr2.Text = fmSRG20mAKorr.Text
     End Sub
 

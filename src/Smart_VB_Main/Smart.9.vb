@@ -291,20 +291,20 @@ Partial Public Class Smart
         fmWEL.SelectedValue = 0
     End Sub
     'Max Anazahl Impulse abhänding machen von LIMITM
-    Private Sub fmLimitM_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmLimitM_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmLimitM.Leave
         ' Lowering Maximum below a field's current Value pulls that Value down to the new limit,
         ' so both impulse counts never exceed LimitM.
         fmMaxMAuf.Maximum = CType(fmLimitM.Text, Decimal)
         fmMaxMZu.Maximum = CType(fmLimitM.Text, Decimal)
     End Sub
     'Der Wert von fmOut20mAKorr muss übergeben in fmOut20mAKorr2
-    Private Sub fmOut20mAKorr_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmOut20mAKorr_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmOut20mAKorr.Leave
         ' The value is copied as text to the mirrored field. Together with fmOut20mAKorr2_Leave
         ' this keeps both fields equal whichever one was edited last.
         fmOut20mAKorr2.Text = fmOut20mAKorr.Text
     End Sub
 
-    Private Sub fmBoolOut20mA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fmBoolOut20mA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmBoolOut20mA.CheckedChanged
         If fmBoolOut20mA.Checked = True Then
             fmOut20mAAnf.Enabled = True
             fmOut20mAEnd.Enabled = True
@@ -316,7 +316,7 @@ Partial Public Class Smart
         End If
     End Sub
 
-    Private Sub fmBoolSRG_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmBoolSRG_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles fmBoolSRG.CheckedChanged
         If fmBoolSRG.Checked = True Then
             fmSRG20mAAnf.Enabled = True
             fmSRG20mAEnd.Enabled = True
@@ -341,17 +341,17 @@ Partial Public Class Smart
             fmPIDPer1.Enabled = False
         End If
     End Sub
-    Private Sub fmSRGPosNot3_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmSRGPosNot3_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmSRGPosNot3.Leave
         ' fmSRGPosNot1 takes its text from fmSRGPosNot3 each time the latter loses focus.
         fmSRGPosNot1.Text = fmSRGPosNot3.Text
     End Sub
     'Der Wert von fmPID20mAKorr muss übergeben in fmPID20mAKorr2
-    Private Sub fmPID20mAKorr_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmPID20mAKorr_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPID20mAKorr.Leave
         ' Paired with fmPID20mAKorr2_Leave, so both PID correction fields hold the same text.
         fmPID20mAKorr2.Text = fmPID20mAKorr.Text
     End Sub
     'TabPagePid soll disable wenn Index=0
-    Private Sub fmBoolPID_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fmBoolPID_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmBoolPID.SelectedIndexChanged
         ' Only index 0 disables the group. Any other index, including -1 when nothing is selected,
         ' enables it.
         If fmBoolPID.SelectedIndex = 0 Then
@@ -383,7 +383,7 @@ Partial Public Class Smart
         End If
     End Sub
     'Profibusadresse enable or disable
-    Private Sub fmBoolProfibus_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fmBoolProfibus_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmBoolProfibus.SelectedIndexChanged
         ' Index 0 disables both address fields. Any other index, including -1, enables them.
         If fmBoolProfibus.SelectedIndex = 0 Then
             fmProfibusAdr1.Enabled = False
@@ -394,7 +394,7 @@ Partial Public Class Smart
         End If
     End Sub
     'Passwort ändern
-    Private Sub chPWDl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chPWDl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chPWDl.Click
         Dim chPWDDialog As New changePWD
         Dim i As Integer
         Dim rm As New Resources.ResourceManager(GetType(Dictionary))
@@ -431,7 +431,7 @@ Partial Public Class Smart
     End Sub
 
     'Passwort ändern
-    Private Sub chPWDs_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chPWDs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles chPWDs.Click
         Dim chPWDDialog As New changePWD
         Dim i As Integer
         Dim rm As New Resources.ResourceManager(GetType(Dictionary))
@@ -462,20 +462,20 @@ Partial Public Class Smart
         End If
     End Sub
     'Der Wert von fmOut20mAKorr2 muss übergeben in fmOut20mAKorr
-    Private Sub fmOut20mAKorr2_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmOut20mAKorr2_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmOut20mAKorr2.Leave
         fmOut20mAKorr.Text = fmOut20mAKorr2.Text
     End Sub
     'Der Wert von fmSRG20mAKorr2 muss übergeben in fmSRG20mAKorr
-    Private Sub fmSRG20mAKorr2_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmSRG20mAKorr2_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmSRG20mAKorr2.Leave
         ' Copies the second SRG correction field back into fmSRG20mAKorr as text.
         fmSRG20mAKorr.Text = fmSRG20mAKorr2.Text
     End Sub
     'Der Wert von fmPID20mAKorr2 muss übergeben in fmPID20mAKorr
-    Private Sub fmPID20mAKorr2_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmPID20mAKorr2_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPID20mAKorr2.Leave
         fmPID20mAKorr.Text = fmPID20mAKorr2.Text
     End Sub
     'Der Wert von KKS prüfen
-    Private Sub fmKKS_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub fmKKS_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmKKS.Leave
         ' Trailing spaces are removed first, so they count neither toward the 15-character limit
         ' nor as characters to check.
         fmKKS.Text = RTrim(fmKKS.Text)

@@ -1,0 +1,104 @@
+''' <summary>
+''' Regeln des Parameterformulars, Passwortwechsel, Seitenansicht und Drucken. Seitenansicht und
+''' Drucken brauchen den Drucker-Stand-in (stubs/printer/start.sh: CUPS mit dem PDF-Drucker).
+''' </summary>
+Public Class SmartFormTests
+    ''' <summary>Beantwortet Monos Dateidialog mit FileName und die Übertragung mit Speichern.</summary>
+    Private Shared Sub Answer(ByVal f As Form, ByVal FileName As String)
+        Dim box As ComboBox = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        If box IsNot Nothing Then
+            box.Text = FileName
+            CType(f.AcceptButton, Button).PerformClick()
+        ElseIf TypeOf f Is TransferWizzard AndAlso CType(f, TransferWizzard).bCW22Save.Visible Then
+            CType(f, TransferWizzard).bCW22Save.PerformClick()
+        End If
+    End Sub
+
+    ''' <summary>Öffnet eine Parameterdatei (Zeilen 0..300) mit Smartcode 5: Stellungsausgang frei.</summary>
+    Private Shared Function Open(ByVal m As Main) As Smart
+        Dim file As String = Path.GetTempFileName()
+        System.IO.File.WriteAllLines(file, Enumerable.Range(0, 301).Select(Function(i) " " & i & " : " & If(i = 98, 5, 0)))
+        OnDialog = Sub(f) Answer(f, file)
+        m.mOpenfromDisk.PerformClick()
+        Return Child(Of Smart)(m)
+    End Function
+
+    <Fact>
+    Public Sub LeavingTheCorrectionCopiesItAndUntickingThePositionOutputDisablesItsFields()
+        Dim m As Main = StartMain("showWizzard=0")
+        Try
+            Dim s As Smart = Open(m)
+            s.Panel.SelectedTab = s.TabPagePositionSignal
+            s.ActiveControl = s.fmOut20mAKorr
+            s.fmOut20mAKorr.Text = "3"
+            s.ActiveControl = s.fmBoolOut20mA
+            Assert.Equal("3.00", s.fmOut20mAKorr2.Text)
+            s.fmBoolOut20mA.Checked = True
+            Assert.True(s.fmOut20mAAnf.Enabled)
+            s.fmBoolOut20mA.Checked = False
+            Assert.False(s.fmOut20mAAnf.Enabled)
+        Finally
+            StopMain()
+        End Try
+    End Sub
+
+    ''' <summary>Altes Passwort ABC (13368) in 17 und 18; das neue 7XY ist (7 * 36 + 33) * 36 + 34.</summary>
+    <Theory>
+    <InlineData(True, 18)>
+    <InlineData(False, 17)>
+    Public Sub AChangedPasswordIsSavedToTheFileAndTheActuator(ByVal LongPassword As Boolean, ByVal Number As Integer)
+        Using act As New Actuator("ID=7,135732", " 17 : 13368", " 18 : 13368", "V19=&H300", "V24=1300")
+            Dim m As Main = StartMain("COM=" & act.Port, "showWizzard=0")
+            Try
+                m.mLoadParameter.PerformClick()
+                Dim s As Smart = Child(Of Smart)(m)
+                s.Panel.SelectedTab = s.TabPagePassword
+                Dim file As String = Path.GetTempFileName() & ".dat"
+                OnDialog = Sub(f)
+                               Dim dlg As changePWD = TryCast(f, changePWD)
+                               If dlg Is Nothing Then Answer(f, file) : Return
+                               dlg.fmoldPWD.Text = "ABC"
+                               dlg.fmnewPWD1.Text = "7XY"
+                               dlg.fmnewPWD2.Text = "7XY"
+                               dlg.fmOK.PerformClick()
+                           End Sub
+                If LongPassword Then s.chPWDl.PerformClick() Else s.chPWDs.PerformClick()
+                Assert.Equal("7XY", If(LongPassword, s.fmlPasswort, s.fmsPasswort).Text)
+                m.mSaveToDiskAs.PerformClick()
+                Assert.Contains(" " & Number & " : 10294", System.IO.File.ReadAllLines(file))
+                m.mSafeParameter.PerformClick()
+                Assert.Equal(10294, act.Parameter(Number))
+                Assert.Empty(Messages)
+            Finally
+                StopMain()
+            End Try
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("XYZ", "111", "changePWDoldError")>
+    <InlineData("ABC", "112", "changePWDnewError")>
+    Public Sub AWrongOldOrUnequalNewPasswordIsRefused(ByVal Old As String, ByVal New2 As String, ByVal Key As String)
+        Dim m As Main = StartMain("showWizzard=0")
+        Try
+            Dim s As Smart = Child(Of Smart)(m)
+            s.Panel.SelectedTab = s.TabPagePassword
+            s.fmlPasswort.Text = "ABC"
+            Dim shown As Integer = 0
+            OnDialog = Sub(f)
+                           Dim dlg As changePWD = CType(f, changePWD)
+                           shown += 1
+                           If shown > 1 Then dlg.fmCancel.PerformClick() : Return
+                           dlg.fmoldPWD.Text = Old
+                           dlg.fmnewPWD1.Text = "111"
+                           dlg.fmnewPWD2.Text = New2
+                           dlg.fmOK.PerformClick()
+                       End Sub
+            s.chPWDl.PerformClick()
+            Assert.Equal({New Resources.ResourceManager(GetType(Dictionary)).GetString(Key)}, Messages)
+            Assert.Equal("ABC", s.fmlPasswort.Text)
+        Finally
+            StopMain()
+        End Try
+    End Sub
+End Class
