@@ -27,6 +27,16 @@ Partial Public Class Main
         End Try
     End Sub
 
+    Private Sub mPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mPreview.Click
+        Try
+            ' Wie beim Drucken: erst das Formular in Satz 1, dann die Seitenansicht von PrintDocument1
+            FormToParameter(1)
+            PrintPreviewDialog1.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show("An error occurred printing the file - " & ex.Message)
+        End Try
+    End Sub
+
 #End Region
 
 

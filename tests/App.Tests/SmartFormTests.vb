@@ -101,4 +101,53 @@ Public Class SmartFormTests
             StopMain()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ThePreviewDrawsThePageFromTheFormValues()
+        Dim m As Main = StartMain("showWizzard=0")
+        Try
+            Dim Page = Function(Password As String) As Drawing.Bitmap
+                           Child(Of Smart)(m).fmlPasswort.Text = Password
+                           Dim shot As Drawing.Bitmap = Nothing
+                           OnDialog = Sub(f)
+                                          Dim p As PrintPreviewDialog = CType(f, PrintPreviewDialog)
+                                          p.Size = New Drawing.Size(900, 1000)
+                                          shot = New Drawing.Bitmap(p.PrintPreviewControl.Width, p.PrintPreviewControl.Height)
+                                          p.PrintPreviewControl.DrawToBitmap(shot, New Drawing.Rectangle(Drawing.Point.Empty, shot.Size))
+                                          p.Close()
+                                      End Sub
+                           m.mPreview.PerformClick()
+                           Return shot
+                       End Function
+            Dim a As Drawing.Bitmap = Page("000")
+            Dim b As Drawing.Bitmap = Page("7XY")
+            Assert.Empty(Messages)
+            Assert.Contains(Enumerable.Range(0, a.Width * a.Height), Function(i) a.GetPixel(i Mod a.Width, i \ a.Width) <> b.GetPixel(i Mod a.Width, i \ a.Width))
+        Finally
+            StopMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintingWritesThePageToThePdfPrinter()
+        Dim m As Main = StartMain("showWizzard=0")
+        Try
+            Child(Of Smart)(m).fmlPasswort.Text = "7XY"
+            Dim since As DateTime = DateTime.Now
+            Dim PdfText = Function() As String
+                              Dim dir As New DirectoryInfo(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"))
+                              Dim pdf As FileInfo = If(dir.Exists, dir.GetFiles("*.pdf").FirstOrDefault(Function(p) p.LastWriteTime >= since), Nothing)
+                              If pdf Is Nothing Then Return ""
+                              Dim text As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                              Return text.StandardOutput.ReadToEnd()
+                          End Function
+            OnDialog = Sub(f) CType(f.AcceptButton, Button).PerformClick()
+            m.mPrint.PerformClick()
+            Wait(60000, Function() PdfText().Contains("7XY"))
+            Assert.Empty(Messages)
+            Assert.Contains("7XY", PdfText())
+        Finally
+            StopMain()
+        End Try
+    End Sub
 End Class
