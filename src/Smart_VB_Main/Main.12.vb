@@ -31,7 +31,10 @@ Partial Public Class Main
         Try
             ' Wie beim Drucken: erst das Formular in Satz 1, dann die Seitenansicht von PrintDocument1
             FormToParameter(1)
+            Dim Controller As Printing.PrintController = PrintDocument1.PrintController
             PrintPreviewDialog1.ShowDialog()
+            ' Mono lässt den Controller der Vorschau im Dokument stehen, danach würde Drucken nichts drucken
+            PrintDocument1.PrintController = Controller
         Catch ex As Exception
             MessageBox.Show("An error occurred printing the file - " & ex.Message)
         End Try

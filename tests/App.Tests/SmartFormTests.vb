@@ -129,7 +129,7 @@ Public Class SmartFormTests
     End Sub
 
     <Fact>
-    Public Sub PrintingWritesThePageToThePdfPrinter()
+    Public Sub PrintingAfterThePreviewWritesThePageToThePdfPrinter()
         Dim m As Main = StartMain("showWizzard=0")
         Try
             Child(Of Smart)(m).fmlPasswort.Text = "7XY"
@@ -141,9 +141,12 @@ Public Class SmartFormTests
                               Dim text As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
                               Return text.StandardOutput.ReadToEnd()
                           End Function
-            OnDialog = Sub(f) CType(f.AcceptButton, Button).PerformClick()
+            OnDialog = Sub(f)
+                           If TypeOf f Is PrintPreviewDialog Then f.Refresh() : f.Close() Else CType(f.AcceptButton, Button).PerformClick()
+                       End Sub
+            m.mPreview.PerformClick()
             m.mPrint.PerformClick()
-            Wait(60000, Function() PdfText().Contains("7XY"))
+            Wait(30000, Function() PdfText().Contains("7XY"))
             Assert.Empty(Messages)
             Assert.Contains("7XY", PdfText())
         Finally
