@@ -134,21 +134,18 @@ Public Class SmartFormTests
         Try
             Child(Of Smart)(m).fmlPasswort.Text = "7XY"
             Dim since As DateTime = DateTime.Now
-            Dim PdfText = Function() As String
-                              Dim dir As New DirectoryInfo(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"))
-                              Dim pdf As FileInfo = If(dir.Exists, dir.GetFiles("*.pdf").FirstOrDefault(Function(p) p.LastWriteTime >= since), Nothing)
-                              If pdf Is Nothing Then Return ""
-                              Dim text As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-                              Return text.StandardOutput.ReadToEnd()
-                          End Function
+            ' cups-pdf legt jeden Auftrag in ~/PDF ab; andere Aufträge dort zählen nicht.
+            Dim dir As DirectoryInfo = Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"))
+            Dim Printed = Function() dir.GetFiles("*.pdf").Any(
+                              Function(p) p.LastWriteTime >= since AndAlso Process.Start(New ProcessStartInfo("pdftotext", """" & p.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd().Contains("7XY"))
             OnDialog = Sub(f)
                            If TypeOf f Is PrintPreviewDialog Then f.Refresh() : f.Close() Else CType(f.AcceptButton, Button).PerformClick()
                        End Sub
             m.mPreview.PerformClick()
             m.mPrint.PerformClick()
-            Wait(30000, Function() PdfText().Contains("7XY"))
+            Wait(30000, Printed)
             Assert.Empty(Messages)
-            Assert.Contains("7XY", PdfText())
+            Assert.True(Printed())
         Finally
             StopMain()
         End Try
