@@ -346,10 +346,10 @@ Partial Public Class Smart
                         End If
                     Next
 
+                    Me.fmTable1.Controls.Add(A_DDM)
                     A_DDM.DataSource = A_DDMDropList
                     A_DDM.DisplayMember = "Name"
                     A_DDM.ValueMember = "Value"
-                    Me.fmTable1.Controls.Add(A_DDM)
 
                     ' This has to run after Controls.Add, because the control is found by name in
                     ' fmTable1. The text becomes the label of the choice whose ID equals Val of

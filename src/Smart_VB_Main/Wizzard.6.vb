@@ -130,10 +130,10 @@ ERRHDL:
                             ParList.Add(New Parameter(Main.VerValBez(i, j), Main.VerValID(i, j)))
                         End If
                     Next j
+                    fmTable1.Controls.Add(VerParDB)
                     VerParDB.DataSource = ParList
                     VerParDB.DisplayMember = "Name"
                     VerParDB.ValueMember = "Value"
-                    fmTable1.Controls.Add(VerParDB)
                 End If
             End If
 		Next i
