@@ -87,7 +87,7 @@ Partial Public Class Wizzard
         ' Inverse of the slider scaling: text 1.37 gives 137. The result must lie within the
         ' slider's Minimum..Maximum, or the assignment throws ArgumentOutOfRangeException. The
         ' text is parsed with the current culture's decimal separator.
-        TrackBar1.Value = Math.Round(fmDrehmoKalibLinks.Text * 100)
+        TrackBar1.Value = Math.Round(fmDrehmoKalibLinks.Value * 100)
     End Sub
 
     Private Sub SetDELCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetDELCal.Click

@@ -455,7 +455,7 @@ Err:
     Private Sub fmDrehmoKalibRechts_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fmDrehmoKalibRechts.ValueChanged
         ' Example: 1.25 sets 125. A value outside the TrackBar's Minimum to Maximum throws
         ' ArgumentOutOfRangeException.
-        TrackBar2.Value = fmDrehmoKalibRechts.Text * 100
+        TrackBar2.Value = fmDrehmoKalibRechts.Value * 100
     End Sub
 End Class
 End Namespace
