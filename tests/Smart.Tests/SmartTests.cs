@@ -100,7 +100,7 @@ namespace Smart.Tests
             Assert.Equal(Items, RawSerializer.DeserializeSimpleArray(new MemoryStream(bytes), typeof(Vertex), 2));
         }
 
-        [Only32BitFact]
+        [Fact]
         public void SerializeArrayWritesStructsInTurn()
         {
             var stream = new MemoryStream();
@@ -108,16 +108,6 @@ namespace Smart.Tests
             Assert.Equal(RawSerializer.SerializeArray(Items), stream.ToArray());
             stream.Position = 0;
             Assert.Equal(Items, RawSerializer.DeserializeArray(stream, typeof(Vertex), 2));
-        }
-
-        // SerializeArray steps its pointer with IntPtr.ToInt32, which cuts a 64-bit address:
-        // .NET x64 throws OverflowException, 64-bit Mono writes to a wild address and crashes the run.
-        sealed class Only32BitFactAttribute : FactAttribute
-        {
-            public Only32BitFactAttribute()
-            {
-                if (IntPtr.Size != 4) Skip = "library bug: RawSerializer.SerializeArray works only in a 32-bit process";
-            }
         }
     }
 

@@ -87,8 +87,7 @@ namespace Smart.Helper
             for (int i=0; i<count; i++)
             {
                 Marshal.StructureToPtr( objects.GetValue(i), ptr, false );
-				// The pointer is taken as 32 bits, which holds only in a 32-bit process.
-				ptr = new IntPtr( ptr.ToInt32() + size );
+				ptr = IntPtr.Add( ptr, size );
             }
             gch.Free();
             return buffer;
@@ -108,7 +107,7 @@ namespace Smart.Helper
 			for (int i=0; i<count; i++)
 			{
 				Marshal.StructureToPtr( objects.GetValue(i), ptr, false );
-				ptr = new IntPtr( ptr.ToInt32() + size );
+				ptr = IntPtr.Add( ptr, size );
 			}
 			stream.Write(buffer, 0, totalLength);
 			gch.Free();
