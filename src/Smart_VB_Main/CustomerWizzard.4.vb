@@ -157,7 +157,7 @@ Partial Public Class CustomerWizzard
             fmTimerStatus.Text = "2.2-openFile"
             fmArt.Text = "2.6"
             fmCCWT22.Text = rm.GetString("fmCW1Button6")
-            ' Choice 2.6 unchecks and hides fmCW22CB1. No branch here makes it visible again.
+            ' Choice 2.6 unchecks and hides fmCW22CB1; bCW32New_Click shows and ticks it again.
             fmCW22CB1.Checked = False
             fmCW22CB1.Visible = False
         End If
@@ -313,6 +313,8 @@ Partial Public Class CustomerWizzard
         lbCW22Text2.Text = ""
         lbCW22Text7.Text = ""
         fmCW22File.Text = ""
+        fmCW22CB1.Visible = True
+        fmCW22CB1.Checked = True
         TabControl1.SelectedTab = Start
     End Sub
 

@@ -165,9 +165,8 @@ Partial Public Class Main
         ' apart again while the operation value stays below 16.
         pL(85, Spalte) = CType((Val(fmSmart.fmLUXOperation.SelectedValue) + Val(fmSmart.fmLUXIdle.SelectedValue) * 16), Integer)
 
-        ' CType on text throws for empty or non-numeric input, so these fields must hold whole
-        ' numbers.
-        pL(86, Spalte) = CType(fmSmart.fmBereitVerz.Text, Integer)
+        ' Stored in tenths, like the times above. CDbl throws for empty or non-numeric text.
+        pL(86, Spalte) = CType(CDbl(fmSmart.fmBereitVerz.Text) * 10, Integer)
 
         pL(87, Spalte) = CType(fmSmart.fmProjekt.Value, Integer)
         pL(88, Spalte) = CType(fmSmart.fmProjektSub.Value, Integer)

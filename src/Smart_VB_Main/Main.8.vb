@@ -113,7 +113,7 @@ Partial Public Class Main
                 ' in " P00042" is not read, so the order must match the VerID order used when
                 ' saving.
                 If Strings.Left(FileLine, 2) = " P" Then
-                    VerVal(i) = FirmwareToInteger(Mid(FileLine, InStr(1, FileLine, ":") + 2, Len(FileLine) - InStr(1, FileLine, ":") - 1))
+                    VerVal(i) = Trim(Mid(FileLine, InStr(1, FileLine, ":") + 2, Len(FileLine) - InStr(1, FileLine, ":") - 1))
                     i = i + 1
                 End If
 
@@ -475,9 +475,8 @@ Partial Public Class Main
         ' Reads the device into column 3, so column 1, which the form uses, stays unchanged.
         ActuatorToParameter(3, 1)
         fmParameterList.Visible = True
+        fmParameterList.fmParameterList.Items.Clear()
         For Anz = 0 To 299
-            ' Rows are added without clearing the list, so each use appends another 300 entries (0
-            ' to 299).
             Dim lvi As New ListViewItem(New String() {Anz, pL(Anz, 3)})
             fmParameterList.fmParameterList.Items.AddRange(New ListViewItem() {lvi})
         Next

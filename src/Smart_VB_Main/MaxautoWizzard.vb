@@ -56,7 +56,7 @@ Public Class MaxautoWizzard
     Private Sub fmDrehmoKalibLinks_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fmDrehmoKalibLinks.ValueChanged
         ' TrackBar.Value throws outside 25 to 400. The NumericUpDown range of 0.25 to 4.00, times
         ' 100, maps exactly onto it: 1.25 gives 125.
-        TrackBar1.Value = CType(fmDrehmoKalibLinks.Text * 100, Integer)
+        TrackBar1.Value = CType(fmDrehmoKalibLinks.Value * 100, Integer)
     End Sub
 
     Private Sub SetDELCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetDELCal.Click
@@ -337,7 +337,7 @@ Public Class MaxautoWizzard
     End Sub
 
     Private Sub fmDrehmoKalibRechts_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles fmDrehmoKalibRechts.ValueChanged
-        TrackBar2.Value = CType(fmDrehmoKalibRechts.Text * 100, Integer)
+        TrackBar2.Value = CType(fmDrehmoKalibRechts.Value * 100, Integer)
     End Sub
 
     Private Sub SetRot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetRot.Click

@@ -230,7 +230,7 @@ Partial Public Class Smart
         ' Sends the current codes and serial words to the generator dialog. Only the two
         ' smartcodes come back, and only on OK.
         Dim dlg = New Smartcode_generate
-        dlg.fmSmartcodeLow.Text = fmSmartcodeLow.Text
+        dlg.fmSmartcodeLow.Value = fmSmartcodeLow.Value
         dlg.fmSmartcodeHigh.Text = fmSmartcodeHigh.Text
         dlg.fmElCodeL.Text = fmElCodeL.Text
         dlg.fmElCodeH.Text = fmElCodeH.Text
@@ -264,11 +264,11 @@ Partial Public Class Smart
 	''' field left last wins.
 	''' </summary>
 	Private Sub fmPotiSinn_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPotiSinn.Leave
-		fmPotiSinn2.Text = fmPotiSinn.Text
+		fmPotiSinn2.Value = fmPotiSinn.Value
 	End Sub
 
 	Private Sub fmPotiSinn2_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPotiSinn2.Leave
-		fmPotiSinn.Text = fmPotiSinn2.Text
+		fmPotiSinn.Value = fmPotiSinn2.Value
 	End Sub
 
 	Private Sub fmPIDPer1_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmPIDPer1.Leave

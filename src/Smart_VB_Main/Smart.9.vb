@@ -428,6 +428,7 @@ Partial Public Class Smart
         If i = 1 Then
             fmlPasswort.Text = chPWDDialog.fmnewPWD1.Text
         End If
+        chPWDDialog.Dispose()
     End Sub
 
     'Passwort ändern
@@ -460,6 +461,7 @@ Partial Public Class Smart
         If i = 1 Then
             fmsPasswort.Text = chPWDDialog.fmnewPWD1.Text
         End If
+        chPWDDialog.Dispose()
     End Sub
     'Der Wert von fmOut20mAKorr2 muss übergeben in fmOut20mAKorr
     Private Sub fmOut20mAKorr2_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles fmOut20mAKorr2.Leave

@@ -66,7 +66,7 @@ Namespace Smart_VB_Main
         Dim i As Integer
         fmFeatures.Items.Clear()
         For i = 0 To 15
-            If (CInt(Val(fmSmartcodeLow.Text)) And (1 << i)) <> 0 Then fmFeatures.Items.Add(rm.GetString("Smartcode0x" & Hex(1 << i).PadLeft(4, "0"c)))
+            If (CInt(fmSmartcodeLow.Value) And (1 << i)) <> 0 Then fmFeatures.Items.Add(rm.GetString("Smartcode0x" & Hex(1 << i).PadLeft(4, "0"c)))
         Next i
     End Sub
 

@@ -1,5 +1,5 @@
 Public Class ActuatorTests
-    Private Shared ReadOnly State() As String = {"ID=7,135732", " 2 : 60", " 11 : 0", " 20 : 12345", " 21 : 42", " 27 : 2222", " 28 : 11", " 98 : 5", " 99 : 2", "V19=&H300", "V24=1300", "V25=&H11", "H=12,125", "H=3,1000"}
+    Private Shared ReadOnly State() As String = {"ID=7,135732", " 2 : 60", " 11 : 0", " 20 : 12345", " 21 : 42", " 27 : 2222", " 28 : 11", " 86 : 50", " 98 : 5", " 99 : 2", "V19=&H300", "V24=1300", "V25=&H11", "H=12,125", "H=3,1000"}
 
     Private Shared Function Start(ByVal act As Actuator, ByVal ParamArray More() As String) As Main
         Return StartMain(New String() {"COM=" & act.Port, "showWizzard=0"}.Concat(More).ToArray())
@@ -31,7 +31,12 @@ Public Class ActuatorTests
             Dim m As Main = Start(act)
             Try
                 m.mLoadParameter.PerformClick()
-                Child(Of Smart)(m).fmPotiSinn.Value = 1
+                ' Die Drehrichtung im zweiten Feld eingeben und es verlassen.
+                Dim s As Smart = Child(Of Smart)(m)
+                s.Panel.SelectedTab = s.TabPageEndLimit
+                s.ActiveControl = s.fmPotiSinn2
+                s.fmPotiSinn2.Value = 1
+                s.ActiveControl = s.fmPosHyst
                 Dim pagesShown As Integer
                 OnDialog = Sub(f)
                                Dim tw As TransferWizzard = TryCast(f, TransferWizzard)
@@ -40,6 +45,8 @@ Public Class ActuatorTests
                            End Sub
                 m.mSafeParameter.PerformClick()
                 Assert.Equal(1, act.Parameter(11))
+                ' Unberührt bleibt Parameter 86 (in Zehnteln angezeigt) beim Zurückschreiben gleich.
+                Assert.Equal(50, act.Parameter(86))
                 ' Nach dem Laden zeigt derselbe Assistent nur noch die Seite zum Übertragen.
                 Assert.Equal(1, pagesShown)
                 Assert.Empty(Messages)
@@ -113,6 +120,7 @@ Public Class ActuatorTests
         Using act As New Actuator(State)
             Dim m As Main = Start(act)
             Try
+                m.mParameterList.PerformClick()
                 m.mParameterList.PerformClick()
                 Dim list As ParameterList = Application.OpenForms.OfType(Of ParameterList)().First()
                 Assert.Equal(300, list.fmParameterList.Items.Count)

@@ -78,7 +78,10 @@ Public Class CustomerWizzardTests
                               w.bCW32New.PerformClick()
                               Assert.Same(w.Start, w.TabControl1.SelectedTab)
                               Assert.Equal("", w.fmCW22File.Text & w.fmTimerStatus.Text)
-                              w.bCW1Exit.PerformClick()
+                              ' Nach "Neu" steht "Endlagen übernehmen" wieder wie im frischen Assistenten.
+                              Choose(w, 3)
+                              Assert.True(w.fmCW22CB1.Visible And w.fmCW22CB1.Checked)
+                              w.Close()
                           End Sub)
                 Assert.Equal(77, act.Parameter(4))
             Finally

@@ -93,17 +93,17 @@ Public Class ShareTests
         Try
             Dim t As TableLayoutPanel = Child(Of Smart)(m).fmTable1
             CType(t.Controls("fmVerP1"), ComboBox).SelectedValue = 3
-            t.Controls("fmVerP2").Text = "4711"
+            t.Controls("fmVerP2").Text = "AB-4711"
             t.Controls("fmVerP4").Text = "2021"
             OnDialog = Sub(f) AnswerFileDialog(f, dir & "/variants.dat")
             m.mSaveToDiskAs.PerformClick()
-            Assert.Equal({" P00001 : 00003", " P00002 : 4711", " P00003 : 00230", " P00004 : 2021"}, PLines(dir & "/variants.dat"))
+            Assert.Equal({" P00001 : 00003", " P00002 : AB-4711", " P00003 : 00230", " P00004 : 2021"}, PLines(dir & "/variants.dat"))
 
             CType(t.Controls("fmVerP1"), ComboBox).SelectedValue = 1
             t.Controls("fmVerP2").Text = ""
             m.mOpenfromDisk.PerformClick()
             Assert.Equal("Stainless steel", t.Controls("fmVerP1").Text)
-            Assert.Equal("4711", t.Controls("fmVerP2").Text)
+            Assert.Equal("AB-4711", t.Controls("fmVerP2").Text)
             Assert.Equal("230 V AC", t.Controls("fmVerP3").Text)
             Assert.Empty(Messages)
         Finally

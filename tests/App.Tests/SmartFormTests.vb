@@ -150,4 +150,54 @@ Public Class SmartFormTests
             StopMain()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TheCharacteristicsEditorKeepsThePointLimitsAndOkCopiesItsPointsIntoTheForm()
+        Dim m As Main = StartMain("showWizzard=0")
+        Try
+            Dim s As Smart = Child(Of Smart)(m)
+            s.Panel.SelectedTab = s.TabPageCharacteristics
+            OnDialog = Sub(f)
+                           Dim p As profiling = CType(f, profiling)
+                           p.V03.Value = 45
+                           p.V04.Value = 95
+                           p.V04.UpButton()
+                           p.V04.UpButton()
+                           p.V30.Value = 35
+                           p.V30.DownButton()
+                           p.V30.DownButton()
+                           p.fmOK.PerformClick()
+                       End Sub
+            s.lbEditCharacteristics.PerformClick()
+            Assert.Equal({"45", "100", "30"}, {s.V03.Text, s.V04.Text, s.V30.Text})
+        Finally
+            StopMain()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheCodesDialogListsTheFeaturesOfTheValueChosenWithItsSpinButton()
+        Dim m As Main = StartMain("showWizzard=0")
+        Try
+            Dim rm As New Resources.ResourceManager(GetType(Dictionary))
+            Dim s As Smart = Child(Of Smart)(m)
+            ' Die Seite gibt erst die Lizenz frei (Main.SecuritySettings); der Test beginnt dahinter.
+            s.TabPageSystem1.Enabled = True
+            s.Panel.SelectedTab = s.TabPageSystem1
+            s.fmSmartcodeLow.Value = 16
+            Dim listed As New List(Of String())
+            OnDialog = Sub(f)
+                           Dim d As Smartcode_generate = CType(f, Smartcode_generate)
+                           listed.Add(d.fmFeatures.Items.Cast(Of String)().ToArray())
+                           d.fmSmartcodeLow.UpButton()
+                           listed.Add(d.fmFeatures.Items.Cast(Of String)().ToArray())
+                           d.fmCancel.PerformClick()
+                       End Sub
+            s.lbCodes.PerformClick()
+            Assert.Equal({rm.GetString("Smartcode0x0010")}, listed(0))
+            Assert.Equal({rm.GetString("Smartcode0x0001"), rm.GetString("Smartcode0x0010")}, listed(1))
+        Finally
+            StopMain()
+        End Try
+    End Sub
 End Class

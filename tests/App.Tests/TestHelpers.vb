@@ -57,16 +57,15 @@ Public Module TestHelpers
     End Sub
 
     Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
-        For Each f As Form In Application.OpenForms
-            If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = MessageAnswer
-                Exit For
-            ElseIf f.Modal AndAlso OnDialog IsNot Nothing Then
-                OnDialog(f)
-                Exit For
-            End If
-        Next
+        Dim forms() As Form = Application.OpenForms.Cast(Of Form)().ToArray()
+        ' Eine Meldung zuerst, auch wenn sie über einem anderen modalen Fenster steht.
+        Dim box As Form = forms.FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+        If box IsNot Nothing Then
+            Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+            box.DialogResult = MessageAnswer
+        ElseIf OnDialog IsNot Nothing AndAlso forms.Any(Function(f) f.Modal) Then
+            OnDialog(forms.First(Function(f) f.Modal))
+        End If
     End Sub
 End Module
 
