@@ -1,9 +1,14 @@
 using System;
+using System.Collections.Specialized;
 using System.IO;
 using System.Runtime.InteropServices;
 using System.Text;
 using Smart.Core;
+using Smart.Exception;
 using Smart.Helper;
+using Smart.Math;
+using Smart.Resources;
+using Smart.Terrain;
 using Xunit;
 
 namespace Smart.Tests
@@ -145,6 +150,111 @@ namespace Smart.Tests
         {
             Assert.Equal("Orphan", new NamingObject("").Name);
             Assert.Equal("Camera", new NamingObject("Camera").Name);
+        }
+    }
+
+    public class LandScapeSetupTests
+    {
+        [Fact]
+        public void TypedRowsSurviveWriteXmlAndReadXml()
+        {
+            var setup = new LandScapeSetup();
+            setup.Terrain.AddTerrainRow("height.raw", "world.dds", "detail.dds", 2f, 0.5f, 3f, 8, 64);
+            setup.Sky.AddSkyRow(500f, "t.dds", "l.dds", "f.dds", "r.dds", "ba.dds", "bo.dds", "Day");
+            var xml = new StringWriter();
+            setup.WriteXml(xml);
+
+            var back = new LandScapeSetup();
+            back.ReadXml(new StringReader(xml.ToString()));
+            LandScapeSetup.TerrainRow terrain = back.Terrain[0];
+            Assert.Equal(1, back.Terrain.Count);
+            Assert.Equal("height.raw", terrain.HeightMap);
+            Assert.Equal("detail.dds", terrain.DetailTexture);
+            Assert.Equal(0.5f, terrain.ScaleY);
+            Assert.Equal(64, terrain.TileSize);
+            Assert.Equal(500f, back.Sky[0].Distance);
+            Assert.Equal("Day", back.Sky[0].Name);
+            Assert.Equal("bo.dds", back.Sky[0].Bottom);
+        }
+    }
+
+    public class DefaultPublisherTests
+    {
+        // The publisher keeps Log.txt open, so read what was appended with shared access.
+        static string Publish(System.Exception exception, NameValueCollection info)
+        {
+            long before = File.Exists("Log.txt") ? new FileInfo("Log.txt").Length : 0;
+            new DefaultPublisher().Publish(exception, info);
+            using (var file = new FileStream("Log.txt", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            {
+                file.Position = before;
+                return new StreamReader(file, Encoding.UTF8).ReadToEnd();
+            }
+        }
+
+        [Fact]
+        public void WritesOneReportWithAllExceptionsToLogTxt()
+        {
+            var notFound = new ObjectNotFound("Sky");
+            notFound.AdditionalInformation.Add("Loader", "OBJ");
+            var report = Publish(new InvalidOperationException("load failed", notFound),
+                new NameValueCollection { { "Scene", "Valley" } });
+
+            Assert.Single(System.Text.RegularExpressions.Regex.Matches(report, "General Information"));
+            Assert.Contains("Scene: Valley", report);
+            Assert.Contains("1) Exception Information", report);
+            Assert.Contains("Exception Type: System.InvalidOperationException", report);
+            Assert.Contains("2) Exception Information", report);
+            Assert.Contains("Exception Type: Smart.Exception.ObjectNotFound", report);
+            Assert.Contains("Message: " + notFound.Message, report);
+            Assert.Contains("AdditionalInformation:" + Environment.NewLine + "Loader: OBJ", report);
+
+            Assert.Contains("No Exception object has been provided.", Publish(null, null));
+        }
+    }
+
+    public class ResourceManagerTests
+    {
+        [Fact]
+        public void FindsAddedNamesUntilClearAll()
+        {
+            var manager = new ResourceManager();
+            var grass = new object();
+            manager.Add("grass.dds", grass);
+            manager.Add("sky.dds", "sky");
+            Assert.Same(grass, manager.GetByName("grass.dds"));
+            Assert.True(manager.IsContain("sky.dds"));
+            Assert.Null(manager.GetByName("rock.dds"));
+            Assert.False(manager.IsContain("rock.dds"));
+            manager.ClearAll();
+            Assert.Null(manager.GetByName("grass.dds"));
+            Assert.False(manager.IsContain("sky.dds"));
+        }
+    }
+
+    public class TriangleAndEdgeTests
+    {
+        [Fact]
+        public void TriangleIndexerCoversZeroToTwo()
+        {
+            var triangle = new Triangle();
+            for (int i = 0; i < 3; i++)
+                triangle[i] = (ushort)(10 + i);
+            Assert.Equal(new ushort[] { 10, 11, 12 }, new[] { triangle.A, triangle.B, triangle.C });
+            Assert.Equal(12, triangle[2]);
+            Assert.Throws<IndexOutOfRangeException>(() => triangle[3]);
+            Assert.Throws<IndexOutOfRangeException>(() => triangle[3] = 1);
+        }
+
+        [Fact]
+        public void ReversedEdgeIsAnotherEdgeWithTheSameHash()
+        {
+            var edge = new Edge(1, 2, 0, 0);
+            var reversed = new Edge(2, 1, 0, 0);
+            Assert.True(edge.Equals(new Edge(1, 2, 5, 6)));
+            Assert.False(edge.Equals(reversed));
+            Assert.False(Edge.IsSame(edge, reversed));
+            Assert.Equal(edge.GetHashCode(), reversed.GetHashCode());
         }
     }
 }
