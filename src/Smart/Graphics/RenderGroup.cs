@@ -90,9 +90,9 @@ namespace Smart.Graphics
 				else
 				{
 					// Otherwise sort by depth.
-					// Transparent objects penalize Z buffer performance,
-					// so we want to render the closest ones first to minimise this.
-					if (d1 < d2)
+					// Transparent objects blend over what is already drawn,
+					// so we render the farthest ones first.
+					if (d1 > d2)
 						return -1;
 					else
 						return 1;
