@@ -44,8 +44,10 @@ namespace Smart.Helper
 			Array arr = Array.CreateInstance(type, count);
 			// This copies raw bytes straight into the array, so it fits only blittable element
 			// types.
-			IntPtr ptr = Marshal.UnsafeAddrOfPinnedArrayElement(arr, 0);
+			GCHandle gch = GCHandle.Alloc(arr, GCHandleType.Pinned);
+			IntPtr ptr = gch.AddrOfPinnedObject();
 			Marshal.Copy(buffer, 0, ptr, totalLength);
+			gch.Free();
 			return arr;
 		}
 
