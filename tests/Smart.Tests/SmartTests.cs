@@ -46,6 +46,8 @@ namespace Smart.Tests
             Assert.Null(t.NextToken);
             Assert.Null(t[2]);
             Assert.Throws<IndexOutOfRangeException>(() => t.CurrentToken);
+            Assert.False(t.Advance("a")); // a second search past the end fails, not throws
+            Assert.False(t.Advance("a", "b"));
         }
     }
 

@@ -44,6 +44,8 @@ namespace Smart.Helper
 		{
 			// The current token is tested first, so a token already at the cursor matches without
 			// the cursor moving.
+			if (currentToken >= tokens.Length)
+				return false;
 			do
 			{
 				if(CurrentToken == token)
@@ -78,6 +80,8 @@ namespace Smart.Helper
 
 		public bool Advance(params string[] tokens)
 		{
+			if (currentToken >= this.tokens.Length)
+				return false;
 			do
 			{
 				foreach(string str in tokens)
