@@ -77,6 +77,7 @@ namespace Smart.Math
             }
             set
             {
+                isNull = false;
                 maxVector = value;
                 UpdateCorners();
             }
@@ -90,6 +91,7 @@ namespace Smart.Math
             }
             set
             {
+                isNull = false;
                 minVector = value;
                 UpdateCorners();
             }
