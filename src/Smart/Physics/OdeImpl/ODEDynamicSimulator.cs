@@ -410,11 +410,11 @@ namespace Smart.Physics.OdeImpl
         }
         public void Shutdown()
         {
-            // Disposing an actor calls Destroy, which removes it from these lists while they are
-            // being enumerated.
-            foreach (DynamicActor a in dynamicsList)
+            // Disposing an actor calls Destroy, which removes it from these lists, so copies of
+            // the lists are enumerated.
+            foreach (DynamicActor a in dynamicsList.ToArray())
                 a.Dispose();
-            foreach (PhysicalActor a in staticsList)
+            foreach (PhysicalActor a in staticsList.ToArray())
                 a.Dispose();
             // ODE is closed only after every actor has released its bodies and geoms.
             world.CloseOde();
