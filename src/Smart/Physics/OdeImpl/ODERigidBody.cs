@@ -257,6 +257,7 @@ namespace Smart.Physics.OdeImpl
             odeMass.SetSphereTotal(mass, radius);
 
             Geom odeGeom = ODEHelper.ConvertTriGeom(geom);
+            world.space.Add(odeGeom);
 
             ODERigidBody rb = new ODERigidBody(world, actor, odeGeom, odeMass);
             rb.Mass = mass;
@@ -274,6 +275,7 @@ namespace Smart.Physics.OdeImpl
             odeMass.SetBoxTotal(mass, size.X, size.Y, size.Z);
 
             Geom odeGeom = ODEHelper.ConvertTriGeom(geom);
+            world.space.Add(odeGeom);
 
             ODERigidBody rb = new ODERigidBody(world, actor, odeGeom, odeMass);
             rb.Mass = mass;
