@@ -40,7 +40,8 @@ namespace Smart.Resources.Loaders
 			// The stream is read strictly in sequence: header, skins, texture coordinates,
 			// triangles, one frame, vertices. The header offsets are not used, so reordering these
 			// reads breaks the parse.
-			FileStream file = new FileStream(ResourceManager.ResourcePath+fullName , FileMode.Open);
+			using (FileStream file = new FileStream(ResourceManager.ResourcePath+fullName , FileMode.Open))
+			{
 
 			//Read MD2 Header
 			MD2_Header header=(MD2_Header)RawSerializer.Deserialize(file, typeof(MD2_Header));
@@ -130,6 +131,7 @@ namespace Smart.Resources.Loaders
 			tempMesh.BoundingBox.SetByMinMaxVector(new Vector3(0,0,0), 
 				new Vector3(scaleFactor*256,scaleFactor*256,scaleFactor*256));
 			return tempMesh;
+			}
 		}
 
 		#region Structures
