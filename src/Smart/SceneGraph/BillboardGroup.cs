@@ -195,7 +195,7 @@ namespace Smart.SceneGraph
 				dirView=billboard.Position-camera.Position;
 				
 				// Calculate camera right
-				rightApper=Vector3.Cross(dirView, this.upUnit);
+				rightApper=Vector3.Cross(this.upUnit, dirView);
 				// Cross product is zero if the view direction is parallel to the up vector, so
 				// normalizing yields an unusable right vector for that billboard.
 				rightApper.Normalize();
