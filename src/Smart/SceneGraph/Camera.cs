@@ -248,7 +248,7 @@ namespace Smart.SceneGraph
             // These are added slightly for overlap purposes (0.11 is a random value!)
             //半角
             float hw = fieldOfView * 0.5f + 0.11f;
-            float hh = fieldOfView / (aspectRatio * 0.5f) + 0.11f;
+            float hh = fieldOfView * 0.5f / aspectRatio + 0.11f;
             //构造一个方程
             Vector3 planeNormal = right;
             planeNormal.TransformCoordinate(Matrix.RotationAxis(up, -hw));
