@@ -243,6 +243,9 @@ namespace Smart.SceneGraph
 			CancelUpdate(child);
 			
 			childNodes.Remove(child);
+			child.Parent = null;
+
+			NeedUpdateTransform();
 		}
 
 		/// <summary>
@@ -281,10 +284,10 @@ namespace Smart.SceneGraph
 		/// </summary>
 		public void DestroySelf()
 		{
-			// Each child's DestroySelf calls RemoveChild on this node while this loop enumerates
-			// childNodes. parent must be non-null here, so a root cannot destroy itself this way.
-			foreach (SceneNode node in childNodes)
-				node.DestroySelf();
+			// Each child's DestroySelf calls RemoveChild on this node, so this loop walks
+			// childNodes backwards. parent must be non-null here, so a root cannot destroy itself this way.
+			for (int i = childNodes.Count - 1; i >= 0; i--)
+				childNodes[i].DestroySelf();
 
 			DetachAllObjects();
 
@@ -479,8 +482,8 @@ namespace Smart.SceneGraph
 
 		protected virtual void UpdateTransformMatrix()
 		{
-			// Row-vector order as used by Direct3D: rotate, then scale, then translate.
-			cachedTransform = Matrix.RotationQuaternion(worldDirection) * Matrix.Scaling(worldScale) * Matrix.Translation(worldPosition);
+			// Row-vector order as used by Direct3D: scale, then rotate, then translate.
+			cachedTransform = Matrix.Scaling(worldScale) * Matrix.RotationQuaternion(worldDirection) * Matrix.Translation(worldPosition);
 			isCachedTransformOutOfDate = false;
 		}
 
@@ -498,8 +501,8 @@ namespace Smart.SceneGraph
 
 		public virtual void Rotate(float yaw,float pitch,float roll)
 		{
-			// Rotates the relative orientation in place on the stored quaternion field.
-			relativeDirection.RotateYawPitchRoll(yaw, pitch, roll);
+			// Adds the rotation to the relative orientation, so repeated calls accumulate.
+			relativeDirection = Quaternion.RotationYawPitchRoll(yaw, pitch, roll) * relativeDirection;
 			NeedUpdateTransform();
 		}
 	}
