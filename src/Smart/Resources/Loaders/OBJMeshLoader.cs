@@ -192,8 +192,10 @@ namespace Smart.Resources.Loaders
 			//Cached vertex normals
             Vector3List vertexNormals = new Vector3List();
 
-			// The file is opened here and never closed by this method.
-			OBJTokens tokens = new OBJTokens(File.OpenRead(ResourceManager.ResourcePath+fullName));
+			// Tokens reads the whole file when it is built, so the file is closed right after.
+			OBJTokens tokens;
+			using (FileStream file = File.OpenRead(ResourceManager.ResourcePath+fullName))
+				tokens = new OBJTokens(file);
 
 			// Skip the preamble
 			while (!tokens.CurrentIsVertex)
