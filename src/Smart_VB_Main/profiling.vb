@@ -1,7 +1,7 @@
 Namespace Smart_VB_Main
 ''' <summary>
 ''' Modaler Editor der Drehmomentkennlinie (Smart.lbEditCharacteristics_Click): V(n) und V(n+22) sind
-''' Low- und High-Byte des Kennlinienpunkts pL(170+n), n = 0..21 (Main.6.vb).
+''' Low- und High-Byte des Kennlinienpunkts pL(170+n), n = 0..21 (Main.FormToParameter.vb).
 ''' </summary>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Public Class profiling
     Inherits System.Windows.Forms.Form
