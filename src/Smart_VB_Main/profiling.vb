@@ -22,7 +22,7 @@ Namespace Smart_VB_Main
             Me.Controls.Add(lb)
             V(n).SetBounds(72, 8 + n * 24, 64, 20)
             V(n + 22).SetBounds(144, 8 + n * 24, 64, 20)
-            ' Grenzen und Schritt wie die Punktfelder V00..V43 in Smart.5.Designer.vb.
+            ' Grenzen und Schritt wie die Punktfelder V00..V43 in Smart.InitializeComponentPart6.Designer.vb.
             V(n).Minimum = 30
             V(n + 22).Minimum = 30
             V(n).Increment = 5
