@@ -399,6 +399,7 @@ Partial Public Class CustomerWizzard
         Dim i As Integer
         Dim myLineIndex As Integer = 0
         Dim rm As Resources.ResourceManager = New Resources.ResourceManager(GetType(Dictionary))
+        Dim pLBackup() As Integer = pL.Clone()
 
         ' Slot 301 is reset so a file without a " Ver :" line shows no firmware. The Firmware
         ' field itself is not reset here.
@@ -451,6 +452,7 @@ Partial Public Class CustomerWizzard
             fmTimerStatus.Text = "2.2-openPort"
         Catch ex As Exception
             fmCW22OK1.Visible = False
+            Array.Copy(pLBackup, pL, pLBackup.Length)
         Finally
             If (Not (myFileReader) Is Nothing) Then
                 myFileReader.Close()
