@@ -330,7 +330,7 @@ Partial Public Class CustomerWizzard
                         End If
                     End If
 
-                    lbCW22Text7.Text = lbCW22Text7.Text & vbCrLf & "SMARTCODE: " & Hex(I) & " " & Hex(L) & " " & Hex(K)
+                    lbCW22Text7.Text = lbCW22Text7.Text & vbCrLf & "SMARTCODE: " & Hex(pL(97)) & " " & Hex(pL(98)) & " " & Hex(pL(99))
 
                     ' Orders pL(0) and pL(1) by pL(14): a nonzero pL(14) leaves pL(0) as the
                     ' larger, a zero one leaves it as the smaller. Example: 10 and 20 with
@@ -871,7 +871,7 @@ ProblemKomm21:
 
 ProblemKomm22:
         fmTimerStatus.Text = "2.2-checkKomm"
-        lbCW22Text8.Text = ""
+        lbCW22Text7.Text = ""
         Exit Sub
 
 ProblemKomm4:

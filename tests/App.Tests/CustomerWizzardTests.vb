@@ -61,7 +61,7 @@ Public Class CustomerWizzardTests
     <InlineData(3, 999, 999)>
     <InlineData(6, 999, 999)>
     Public Sub WriteAFileIntoTheActuator(ByVal Choice As Integer, ByVal FabNo As Integer, ByVal ElFabNo As Integer)
-        Dim values As New Dictionary(Of Integer, Integer) From {{4, 77}, {20, FabNo}, {21, 42}, {27, ElFabNo}, {28, 11}}
+        Dim values As New Dictionary(Of Integer, Integer) From {{4, 77}, {97, &H1A2B}, {20, FabNo}, {21, 42}, {27, ElFabNo}, {28, 11}}
         Dim dat As String = Path.GetTempFileName()
         File.WriteAllLines(dat, Enumerable.Range(0, 300).Select(Function(i) Str(i) & " : " & If(values.ContainsKey(i), values(i), 0)))
         Using act As New Actuator(State)
@@ -72,6 +72,8 @@ Public Class CustomerWizzardTests
                               Choose(w, Choice)
                               w.fmCW22File.Text = dat
                               WaitFor(Function() w.bCW22Save.Enabled)
+                              ' Die Datei hat schon die Form der Firmware 1.400: ihr Smartcode wird gezeigt.
+                              Assert.EndsWith("SMARTCODE: 1A2B 0 0", w.lbCW22Text7.Text)
                               w.bCW22Save.PerformClick()
                               WaitFor(Function() w.TabControl1.SelectedTab Is w.TP32)
                               Assert.True(w.lbCW32Smiley.Visible)
