@@ -173,13 +173,13 @@ Partial Public Class Main
             e.Graphics.DrawString(LangResources.GetString("lbRampOrt"), myFont, myBrush, LeftX, CurrentY + (Index * LineSpace), myStringFormat)
             ' Ramp rows divide by the ramp factor chosen by pL(297, 1) and keep two decimals, like
             ' the speed rows.
-            e.Graphics.DrawString(Format(pL(24, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(279, 1)), myFont, myBrush, CenterX, CurrentY + (Index * LineSpace), myStringFormat)
+            e.Graphics.DrawString(Format(pL(24, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(297, 1)), myFont, myBrush, CenterX, CurrentY + (Index * LineSpace), myStringFormat)
             Index += 1
             e.Graphics.DrawString(LangResources.GetString("lbRampFern"), myFont, myBrush, LeftX, CurrentY + (Index * LineSpace), myStringFormat)
-            e.Graphics.DrawString(Format(pL(25, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(279, 1)), myFont, myBrush, CenterX, CurrentY + (Index * LineSpace), myStringFormat)
+            e.Graphics.DrawString(Format(pL(25, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(297, 1)), myFont, myBrush, CenterX, CurrentY + (Index * LineSpace), myStringFormat)
             Index += 1
             e.Graphics.DrawString(LangResources.GetString("lbRampNot"), myFont, myBrush, LeftX, CurrentY + (Index * LineSpace), myStringFormat)
-            e.Graphics.DrawString(Format(pL(26, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(279, 1)), myFont, myBrush, CenterX, CurrentY + (Index * LineSpace), myStringFormat)
+            e.Graphics.DrawString(Format(pL(26, 1) / A_Faktor_Rampe(pL(297, 1)), "0.00") & " " & A_EH_Rampe(pL(297, 1)), myFont, myBrush, CenterX, CurrentY + (Index * LineSpace), myStringFormat)
             Index += 1
             Index += 1
             e.Graphics.DrawString(LangResources.GetString("lbPassword"), myFont, myBrush, CurrentX, CurrentY + (Index * LineSpace), myStringFormat)
@@ -631,6 +631,12 @@ Partial Public Class Main
         Catch ex As Exception
             ' The message shows only the exception text, with no indication of which row failed.
             MessageBox.Show("An error occurred - " & ex.Message)
+        Finally
+            If myFont IsNot Nothing Then myFont.Dispose()
+            If FontTitle IsNot Nothing Then FontTitle.Dispose()
+            If myBrush IsNot Nothing Then myBrush.Dispose()
+            If myPen IsNot Nothing Then myPen.Dispose()
+            If myStringFormat IsNot Nothing Then myStringFormat.Dispose()
         End Try
 
     End Sub
