@@ -13,7 +13,6 @@ Namespace Smart_VB_Main
 
             For x = 0 To 100
                 VerID(x) = 0
-                x += 1
             Next
 
 
