@@ -264,8 +264,8 @@ Partial Public Class Main
         Dim res As String = ""
 
         Do
-            res = IIf((val / 2) = Int(val / 2), "0", "1") & res
-            val = Int(val / 2)
+            res = IIf((val And 1L) = 0, "0", "1") & res
+            val = (val >> 1) And &H7FFFFFFFFFFFFFFFL
         Loop Until val = 0
 
         For vali = 1 To 64
@@ -338,7 +338,7 @@ Partial Public Class Main
             Secs = (WorkTime - Days * 3600 * 24 - Hrs * 3600 - Mins * 60) Mod (60)
             Return Format(Days, "00") & "d " & Format(Hrs, "00") & "h"
         ElseIf Val < 10000 Then
-            MsgBox(Val)
+            System.Diagnostics.Debug.WriteLine(Val)
             ' Days exceed 99 here, and Format "00" then prints more digits: 9999 -> 192801600 s ->
             ' "2231d 12h".
             WorkTime = 8640000 + 43200 * (Val - 5736)

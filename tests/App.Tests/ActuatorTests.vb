@@ -1,5 +1,5 @@
 Public Class ActuatorTests
-    Private Shared ReadOnly State() As String = {"ID=7,135732", " 2 : 60", " 11 : 0", " 20 : 12345", " 21 : 42", " 27 : 2222", " 28 : 11", " 86 : 50", " 98 : 5", " 99 : 2", "V19=&H300", "V24=1300", "V25=&H11", "H=12,125", "H=3,1000"}
+    Private Shared ReadOnly State() As String = {"ID=7,135732", " 2 : 60", " 11 : 0", " 20 : 12345", " 21 : 42", " 27 : 2222", " 28 : 11", " 86 : 50", " 98 : 5", " 99 : 2", "V19=&H300", "V24=1300", "V25=&H11", "H=12,125", "H=3,1000", "H=3,6000"}
 
     Private Shared Function Start(ByVal act As Actuator, ByVal ParamArray More() As String) As Main
         Return StartMain(New String() {"COM=" & act.Port, "showWizzard=0"}.Concat(More).ToArray())
@@ -106,6 +106,9 @@ Public Class ActuatorTests
             h.Historyupdate()
             Assert.Equal("01  12  02m 05s", h.HistoryText.Items(0))
             Assert.Equal("02  3  02h 40m", h.HistoryText.Items(1))
+            ' Zeitcodes ab 5736 zählen in halben Tagen, ohne Meldung.
+            Assert.Equal("03  3  232d 00h", h.HistoryText.Items(2))
+            Assert.Empty(Messages)
         End Using
         Try
             Child(Of History)(m).Historyupdate()
