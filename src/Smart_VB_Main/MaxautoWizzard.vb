@@ -260,8 +260,8 @@ Public Class MaxautoWizzard
     End Sub
 
     ''' <summary>
-    ''' Cancelling the dialog keeps the previous myFileName, and SaveParameterToDisk still runs,
-    ''' writing to the last chosen file. Before any choice myFileName is Nothing, which VB compares
+    ''' Cancelling the dialog keeps the previous myFileName and writes nothing; SaveParameterToDisk
+    ''' runs only after OK. Before any choice myFileName is Nothing, which VB compares
     ''' equal to "", so nothing is written.
     ''' </summary>
     Private Sub SaveToDiskAsDialog()
@@ -275,9 +275,8 @@ Public Class MaxautoWizzard
 
         If dlgSave.ShowDialog() = DialogResult.OK Then
             myFileName = dlgSave.FileName
+            Call SaveParameterToDisk()
         End If
-
-        Call SaveParameterToDisk()
 
     End Sub
 
@@ -479,7 +478,7 @@ Public Class MaxautoWizzard
                 i += 1
             Loop
 
-            If (i = 5) Then
+            If (EndFound <> 1) Then
                 StateS4Set.Text = "Error"
                 StateS4Set.ForeColor = Color.Red
                 Beep()
@@ -493,7 +492,7 @@ Public Class MaxautoWizzard
                     i += 1
                 Loop
 
-                If (i = 5) Then
+                If (EndFound <> 1) Then
                     StateS4Set.Text = "Error"
                     StateS4Set.ForeColor = Color.Red
                     Beep()
@@ -527,7 +526,7 @@ Public Class MaxautoWizzard
             i += 1
         Loop
 
-        If (i = 10) Then
+        If (EndFound <> 1) Then
             StateBackup.Text = "Error"
             StateBackup.ForeColor = Color.Red
             Beep()
