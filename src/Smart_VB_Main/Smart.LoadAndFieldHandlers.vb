@@ -212,6 +212,7 @@ Partial Public Class Smart
 			V42.Text = dlg.V42.Text
 			V43.Text = dlg.V43.Text
         End If
+        dlg.Dispose()
     End Sub
 
 #End Region
@@ -246,6 +247,7 @@ Partial Public Class Smart
             fmSmartcodeLow.Text = dlg.fmSmartcodeLow.Text
             fmSmartcodeHigh.Text = dlg.fmSmartcodeHigh.Text
         End If
+        dlg.Dispose()
     End Sub
 
     Private Sub lbElSerieRandom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lbElSerieRandom.Click
