@@ -112,7 +112,7 @@ Partial Public Class Smart
         lbReal17ConfSelect.Text = mgr.GetString("lbReal17ConfSelect")
 
         TabPageOutput2.Text = mgr.GetString("lbRlaiOutput")
-        TabPageOutput.TabIndex = 11
+        TabPageOutput2.TabIndex = 11
         lbRelOut1Mask.Text = mgr.GetString("lbRelOut1Mask")
         lbRelOut2Mask.Text = mgr.GetString("lbRelOut2Mask")
         lbRelOut3Mask.Text = mgr.GetString("lbRelOut3Mask")
@@ -259,7 +259,7 @@ Partial Public Class Smart
         lbEditCharacteristics.Text = mgr.GetString("lbEditCharacteristics")
 
         TabPageMotor.Text = mgr.GetString("lbMotor")
-        TabPageCharacteristics.TabIndex = 24
+        TabPageMotor.TabIndex = 24
         lbPhaseDetection.Text = mgr.GetString("lbPhaseDetection")
         lbBereitVerz.Text = mgr.GetString("lbBereitVerz")
         lbFailSafe.Text = mgr.GetString("lbFailSafe")
