@@ -530,7 +530,7 @@ SmartcodeOK:
                             If FirmwareVersion < Main.Firmware_Smartcodes Then
                                 'Neue Smartcodeparamter z.b. wegen 20mA kornr. setzen
                                 If SetOneParameter(98, fmSmartcodeLow.Text Mod 256) = IRDAOK Then
-                                    If SetOneParameter(99, Int(fmSmartcodeLow.Text / 256)) = IRDAOK Then
+                                    If SetOneParameter(99, fmSmartcodeHigh.Text) = IRDAOK Then
                                         GoTo SmartcodeOK1
                                     End If
                                 End If
