@@ -159,10 +159,9 @@ Err:
         DlgSave.FileName = Format(pL(21), "0000") & " " & Format(pL(20), "0000") & ".dat"
         If DlgSave.ShowDialog() = DialogResult.OK Then
             myFileName = DlgSave.FileName
+            SaveParameterToDisk()
         End If
-        ' On cancel, myFileName keeps its earlier value. SaveParameterToDisk skips only when that
-        ' is empty.
-        SaveParameterToDisk()
+        ' On cancel, myFileName keeps its earlier value and nothing is written.
     End Sub
 
     Private Sub SaveParameterToDisk()
@@ -426,8 +425,7 @@ Err:
     End Sub
 
     Private Sub SetSollCall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetSollCall.Click
-        ' The result is tested as a truth value here, not compared with IRDAOK.
-        If SetOneParameter(277, Main.ConvFormToParam(fmSRG20mAKorr2.Text * 100)) Then
+        If SetOneParameter(277, Main.ConvFormToParam(fmSRG20mAKorr2.Text * 100)) = IRDAOK Then
             StateSRG20mAKorr2.Text = "OK"
             StateSRG20mAKorr2.ForeColor = Color.Blue
         Else

@@ -38,15 +38,21 @@ Public Class ShareTests
     ''' Benutzer (Feld anklicken leert es, tippen, Enter setzt den Fokus weiter). Das läuft außerhalb
     ''' des Timer-Ticks, damit dessen Meldungen beantwortet werden; mit ReadAndSave danach
     ''' "Speichern" (liest alle Parameter, dann der Speichern-Dialog). Ist nichts mehr offen oder
-    ''' aktiv, schließt der Wizzard.
+    ''' aktiv, schließt der Wizzard. Mit DeleteAndSaveAgain wird die gespeicherte Datei danach
+    ''' gelöscht und ein zweites Speichern im Dialog abgebrochen. Gibt die Zahl der Speichern-Dialoge.
     ''' </summary>
-    Private Shared Sub ShowWizzard(ByVal Com As String, ByVal Serial As String, ByVal ReadAndSave As Boolean)
+    Private Shared Function ShowWizzard(ByVal Com As String, ByVal Serial As String, ByVal ReadAndSave As Boolean, Optional ByVal DeleteAndSaveAgain As String = Nothing) As Integer
         Dim w As New Wizzard
         w.fmMyCom.Text = Com
+        Dim saves As Integer = 0
         Dim Answer As Action(Of Form) = Sub(f)
                                             Dim dlg As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(d) d.Text = "Save As")
                                             If dlg IsNot Nothing Then
-                                                AnswerFileDialog(dlg, Nothing)
+                                                saves += 1
+                                                If saves = 1 Then AnswerFileDialog(dlg, Nothing) Else dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                                            ElseIf Not w.WizzardTimer1.Enabled AndAlso DeleteAndSaveAgain IsNot Nothing AndAlso saves = 1 AndAlso File.Exists(DeleteAndSaveAgain) Then
+                                                File.Delete(DeleteAndSaveAgain)
+                                                w.Button1.PerformClick()
                                             ElseIf Not w.WizzardTimer1.Enabled Then
                                                 w.DialogResult = DialogResult.Cancel
                                             End If
@@ -66,7 +72,8 @@ Public Class ShareTests
                                                        End Sub))
                    End Sub
         w.ShowDialog()
-    End Sub
+        Return saves
+    End Function
 
     <Fact>
     Public Sub AtStartTheVariantTabListsTheShareVariantsWithTheirStandardValues()
@@ -121,6 +128,21 @@ Public Class ShareTests
                 ShowWizzard(act.Port, "10001", True)
                 Assert.Equal({" P00001 : 00003", " P00002 : 4711", " P00003 : 00024", " P00004 : 2021"}, PLines(saved))
                 Assert.Empty(Messages)
+            Finally
+                StopMain()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancellingALaterSaveOfTheFactoryWizardWritesNothing()
+        Dim dir As String = UseShare(True)
+        Using act As New Actuator("ID=7,135732", " 20 : 12345", " 21 : 42", "V24=1300")
+            StartMain("COM=" & act.Port, "showWizzard=0")
+            Try
+                Dim saved As String = dir & "/share/share/data/0042 12345.dat"
+                Assert.Equal(2, ShowWizzard(act.Port, "10001", True, saved))
+                Assert.False(File.Exists(saved))
             Finally
                 StopMain()
             End Try
