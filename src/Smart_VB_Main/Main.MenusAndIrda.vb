@@ -499,6 +499,19 @@ Partial Public Class Main
     End Function
 
     ''' <summary>
+    ''' True when CInt converts the text; an empty text, letters or a number outside Integer give
+    ''' False.
+    ''' </summary>
+    Public Shared Function ConvertsToInt(ByVal text As String) As Boolean
+        Try
+            Dim n As Integer = CInt(text)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Reverses ConvFormToParam for values above 32768, so 65535 gives -1.
     ''' </summary>
     Public Function ConvParamToForm(ByVal Value As Integer) As Integer

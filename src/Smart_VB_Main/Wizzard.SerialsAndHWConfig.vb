@@ -37,11 +37,11 @@ Partial Public Class Wizzard
 		' fails, Error is shown and nothing is written.
 		If Main.IRDAGetFullID(ShortID, LongID) = IRDAOK Then
 			If Main.IRDASetID(ShortID) = IRDAOK Then
-				' Fields are checked only for emptiness; they must hold whole numbers for CInt.
-				If fmElSerie1.Text = "" Then GoTo ERRHDL
-				If fmElSerie2.Text = "" Then GoTo ERRHDL
-				If fmElSerie3.Text = "" Then GoTo ERRHDL
-				If fmElSerie4.Text = "" Then GoTo ERRHDL
+				' Each field must convert with CInt; an empty or unconvertible field shows Error.
+				If Not Main.ConvertsToInt(fmElSerie1.Text) Then GoTo ERRHDL
+				If Not Main.ConvertsToInt(fmElSerie2.Text) Then GoTo ERRHDL
+				If Not Main.ConvertsToInt(fmElSerie3.Text) Then GoTo ERRHDL
+				If Not Main.ConvertsToInt(fmElSerie4.Text) Then GoTo ERRHDL
 				' Writes stop at the first failure, so parameters written before it keep their new
 				' values while Error is shown.
 				If Main.IRDASetParameter(48, CInt(fmElSerie1.Text)) = IRDAOK Then
@@ -68,8 +68,8 @@ ERRHDL:
 		If Main.IRDAGetFullID(ShortID, LongID) = IRDAOK Then
 			If Main.IRDASetID(ShortID) = IRDAOK Then
 
-				If fmElCodeL.Text = "" Then GoTo ERRHDL
-                If fmElCodeH.Text = "" Then GoTo ERRHDL
+				If Not Main.ConvertsToInt(fmElCodeL.Text) Then GoTo ERRHDL
+                If Not Main.ConvertsToInt(fmElCodeH.Text) Then GoTo ERRHDL
 				' The low part goes to parameter 29 and the high part to 30. A failed write to 30
 				' leaves 29 already written.
 				If Main.IRDASetParameter(29, CInt(fmElCodeL.Text)) = IRDAOK Then
