@@ -49,7 +49,7 @@ Public Class changePWD
             For j = 1 To 3
                 If Len(PW) >= j Then
                     i = Asc(Mid(PW, j, 1))
-                    If ((i < 47) Or (i > 57)) And ((i < 65) Or (i > 90)) Then
+                    If ((i < 48) Or (i > 57)) And ((i < 65) Or (i > 90)) Then
                         MsgBox(DefText.GetString("changePWDError"))
                         ' Stop at the first bad character so one field raises one warning.
                         Exit For
