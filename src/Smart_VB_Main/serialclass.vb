@@ -80,14 +80,14 @@ Public Class serialClass
         ' Toggling DTR and RTS and sampling CTS and DSR checks for the dongle. A failed check
         ' returns NoDongle and leaves the port open.
         ComPort.DtrEnable = False
-        If ((ComPort.CtsHolding) = 0) Or ((ComPort.DsrHolding) = 1) Then
+        If ((ComPort.CtsHolding) = False) Or ((ComPort.DsrHolding) = True) Then
             Return errorCodes.NoDongle
         End If
         System.Threading.Thread.Sleep(10)
         ComPort.DtrEnable = True
         System.Threading.Thread.Sleep(10)
         ComPort.RtsEnable = False
-        If ((ComPort.CtsHolding) = 1) Or ((ComPort.DsrHolding) = 0) Then
+        If ((ComPort.CtsHolding) = True) Or ((ComPort.DsrHolding) = False) Then
             Return errorCodes.NoDongle
         End If
         System.Threading.Thread.Sleep(10)
@@ -190,8 +190,8 @@ Public Class serialClass
                     Threading.Thread.Sleep(10)
                     k += ComPort.Read(m, k, 8 - k)
                 End While
-                For i = 0 To 7
-                    retTest(i) = m(i)
+                For j = 0 To 7
+                    retTest(j) = m(j)
                 Next
                 'Test Ob Speedy 2 Echo aktiv eingestellt ist
                 Try
@@ -204,13 +204,13 @@ Public Class serialClass
                         k += ComPort.Read(m, k, 8 - k)
                     End While
                     iecho = 1
-                    For i = 0 To 7
-                        compM(i) = m(i)
+                    For j = 0 To 7
+                        compM(j) = m(j)
                     Next
                 Catch exc As Exception
                     iecho = 0
-                    For i = 0 To 7
-                        compM(i) = retTest(i)
+                    For j = 0 To 7
+                        compM(j) = retTest(j)
                     Next
                 End Try
             Catch ex As Exception
@@ -265,9 +265,9 @@ Public Class serialClass
             Try
                 ComPort.DiscardInBuffer()
                 ComPort.Write(command, 0, 11)
-                k = ComPort.Read(command, 0, 11)
+                k = ComPort.Read(tmp_input, 0, 11)
                 While k < 11
-                    k += ComPort.Read(command, k, 11 - k)
+                    k += ComPort.Read(tmp_input, k, 11 - k)
                 End While
 
             Catch ex As Exception
@@ -338,7 +338,7 @@ Public Class serialClass
         frame.value = 0
         returncode = FullProtocol(frame)
         If returncode = 1 Then
-            parameterValue = frame.readValue
+            If frame.readValue <> parameterValue Then Return errorCodes.Err
         Else
             Return errorCodes.Err
         End If
