@@ -407,13 +407,13 @@ Public Class MaxautoWizzard
 
         ' The full ID is read and selected before the first write, and again after parameters 27
         ' and 28. Every step must succeed for OK. Any failure falls through to Error, with earlier
-        ' writes already on the device. An empty field skips all writes.
+        ' writes already on the device. An empty or unconvertible field skips all writes.
         If (Main.IRDAGetFullID(ShortID, LongID) = IRDAOK) Then
             If (Main.IRDASetID(ShortID) = IRDAOK) Then
-                If (fmFabNrL.Text <> "") Then
-                    If (fmFabNrH.Text <> "") Then
-                        If (fmElFabNrL.Text <> "") Then
-                            If (fmElFabNrH.Text <> "") Then
+                If Main.ConvertsToInt(fmFabNrL.Text) Then
+                    If Main.ConvertsToInt(fmFabNrH.Text) Then
+                        If Main.ConvertsToInt(fmElFabNrL.Text) Then
+                            If Main.ConvertsToInt(fmElFabNrH.Text) Then
                                 If (Main.IRDASetParameter(20, CType(fmFabNrL.Text, Integer)) = IRDAOK) Then
                                     If (Main.IRDASetParameter(21, CType(fmFabNrH.Text, Integer)) = IRDAOK) Then
                                         If (Main.IRDASetParameter(27, CType(fmElFabNrL.Text, Integer)) = IRDAOK) Then

@@ -93,7 +93,7 @@ Partial Public Class Wizzard
     Private Sub SetFabNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetFabNo.Click
         If Main.IRDAGetFullID(ShortID, LongID) <> IRDAOK Then GoTo ERRHDL
         If Main.IRDASetID(ShortID) <> IRDAOK Then GoTo ERRHDL
-        If fmFabNrL.Text = "" Or fmFabNrH.Text = "" Or fmElFabNrL.Text = "" Or fmElFabNrH.Text = "" Then GoTo ERRHDL
+        If Not (Main.ConvertsToInt(fmFabNrL.Text) And Main.ConvertsToInt(fmFabNrH.Text) And Main.ConvertsToInt(fmElFabNrL.Text) And Main.ConvertsToInt(fmElFabNrH.Text)) Then GoTo ERRHDL
         If Main.IRDASetParameter(20, CInt(fmFabNrL.Text)) <> IRDAOK Then GoTo ERRHDL
         If Main.IRDASetParameter(21, CInt(fmFabNrH.Text)) <> IRDAOK Then GoTo ERRHDL
         If Main.IRDASetParameter(27, CInt(fmElFabNrL.Text)) <> IRDAOK Then GoTo ERRHDL

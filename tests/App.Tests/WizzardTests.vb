@@ -60,6 +60,23 @@ Public Class WizzardTests
     End Sub
 
     <Fact>
+    Public Sub LettersInASerialFieldShowErrorAndWriteNothing()
+        Using act As New Actuator(State)
+            Dim w As Wizzard = Run(act.Port, Sub(wz)
+                                                 wz.fmElSerie1.Text = "1"
+                                                 wz.fmElSerie2.Text = "2"
+                                                 wz.fmElSerie3.Text = "3"
+                                                 wz.fmElSerie4.Text = "4X"
+                                                 Click(wz, "SetElSerie")
+                                                 wz.fmFabNrL.Text = "12A45"
+                                                 Click(wz, "SetFabNo")
+                                             End Sub)
+            Assert.Equal({"Error", "Error"}, {w.StateElSerie.Text, w.StateFabNo.Text})
+            Assert.Equal({0, 12345}, {act.Parameter(48), act.Parameter(20)})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SmartcodeBoxesAndValueStayInStep()
         Using act As New Actuator(State)
             Dim steps As New List(Of Integer)
