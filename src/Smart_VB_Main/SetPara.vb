@@ -94,10 +94,8 @@ Public Class SetPara
         dlgSave.FileName = Format(pL(21), "0000") & " " & Format(pL(20), "0000") & ".dat"
         If dlgSave.ShowDialog() = DialogResult.OK Then
             myFileName = dlgSave.FileName
+            SaveParameterToDisk()
         End If
-        ' This also runs when the dialog is cancelled. The name chosen last time is then used, and
-        ' an empty name writes nothing.
-        SaveParameterToDisk()
     End Sub
 
     Private Sub SaveParameterToDisk()
