@@ -318,8 +318,7 @@ Public Class serialClass
         frame.number = parameterNo
         frame.value = 0
         returncode = FullProtocol(frame)
-        ' 1 is errorCodes.OK, because Err is 0 in the enum.
-        If returncode = 1 Then
+        If returncode = errorCodes.OK Then
             parameterValue = frame.readValue
         Else
             Return errorCodes.NoAnswer
@@ -337,7 +336,7 @@ Public Class serialClass
         frame.number = parameterNo
         frame.value = 0
         returncode = FullProtocol(frame)
-        If returncode = 1 Then
+        If returncode = errorCodes.OK Then
             If frame.readValue <> parameterValue Then Return errorCodes.Err
         Else
             Return errorCodes.Err
