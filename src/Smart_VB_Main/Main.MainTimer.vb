@@ -531,9 +531,6 @@ ERROR2_1_LOAD_SCHALT:
 ERROR2_2_LOAD_PANEL: 
         fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
         fmTranferWizzard.lbCW22Text7.Text = ""
-
-        fmTranferWizzard.fmTimerStatus.Text = "2.2-checkKomm"
-        fmTranferWizzard.lbCW22Text7.Text = ""
         fmTranferWizzard.fmIrdaError.Text = Format(TransferCount, "0")
         TransferCount = 0
         fmTranferWizzard.fmCW22Progress.Value = 0
