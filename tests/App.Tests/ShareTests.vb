@@ -38,10 +38,11 @@ Public Class ShareTests
     ''' Benutzer (Feld anklicken leert es, tippen, Enter setzt den Fokus weiter). Das läuft außerhalb
     ''' des Timer-Ticks, damit dessen Meldungen beantwortet werden; mit ReadAndSave danach
     ''' "Speichern" (liest alle Parameter, dann der Speichern-Dialog). Ist nichts mehr offen oder
-    ''' aktiv, schließt der Wizzard. Mit DeleteAndSaveAgain wird die gespeicherte Datei danach
-    ''' gelöscht und ein zweites Speichern im Dialog abgebrochen. Gibt die Zahl der Speichern-Dialoge.
+    ''' aktiv, schließt der Wizzard. Mit MoveAsideAndSaveAgain wird die gespeicherte Datei danach
+    ''' nach "<Name>.first" verschoben und ein zweites Speichern im Dialog abgebrochen. Gibt die Zahl
+    ''' der Speichern-Dialoge.
     ''' </summary>
-    Private Shared Function ShowWizzard(ByVal Com As String, ByVal Serial As String, ByVal ReadAndSave As Boolean, Optional ByVal DeleteAndSaveAgain As String = Nothing) As Integer
+    Private Shared Function ShowWizzard(ByVal Com As String, ByVal Serial As String, ByVal ReadAndSave As Boolean, Optional ByVal MoveAsideAndSaveAgain As String = Nothing) As Integer
         Dim w As New Wizzard
         w.fmMyCom.Text = Com
         Dim saves As Integer = 0
@@ -50,8 +51,8 @@ Public Class ShareTests
                                             If dlg IsNot Nothing Then
                                                 saves += 1
                                                 If saves = 1 Then AnswerFileDialog(dlg, Nothing) Else dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
-                                            ElseIf Not w.WizzardTimer1.Enabled AndAlso DeleteAndSaveAgain IsNot Nothing AndAlso saves = 1 AndAlso File.Exists(DeleteAndSaveAgain) Then
-                                                File.Delete(DeleteAndSaveAgain)
+                                            ElseIf Not w.WizzardTimer1.Enabled AndAlso MoveAsideAndSaveAgain IsNot Nothing AndAlso saves = 1 AndAlso File.Exists(MoveAsideAndSaveAgain) Then
+                                                File.Move(MoveAsideAndSaveAgain, MoveAsideAndSaveAgain & ".first")
                                                 w.Button1.PerformClick()
                                             ElseIf Not w.WizzardTimer1.Enabled Then
                                                 w.DialogResult = DialogResult.Cancel
@@ -125,24 +126,11 @@ Public Class ShareTests
             StartMain("COM=" & act.Port, "showWizzard=0")
             Try
                 Dim saved As String = dir & "/share/share/data/0042 12345.dat"
-                ShowWizzard(act.Port, "10001", True)
-                Assert.Equal({" P00001 : 00003", " P00002 : 4711", " P00003 : 00024", " P00004 : 2021"}, PLines(saved))
-                Assert.Empty(Messages)
-            Finally
-                StopMain()
-            End Try
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub CancellingALaterSaveOfTheFactoryWizardWritesNothing()
-        Dim dir As String = UseShare(True)
-        Using act As New Actuator("ID=7,135732", " 20 : 12345", " 21 : 42", "V24=1300")
-            StartMain("COM=" & act.Port, "showWizzard=0")
-            Try
-                Dim saved As String = dir & "/share/share/data/0042 12345.dat"
                 Assert.Equal(2, ShowWizzard(act.Port, "10001", True, saved))
+                Assert.Equal({" P00001 : 00003", " P00002 : 4711", " P00003 : 00024", " P00004 : 2021"}, PLines(saved & ".first"))
+                ' Das zweite Speichern wurde im Dialog abgebrochen und schreibt nichts.
                 Assert.False(File.Exists(saved))
+                Assert.Empty(Messages)
             Finally
                 StopMain()
             End Try
