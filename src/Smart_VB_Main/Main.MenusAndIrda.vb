@@ -20,10 +20,6 @@ Partial Public Class Main
         FileOpenDialog1.Multiselect = False
         If FileOpenDialog1.ShowDialog() = DialogResult.OK Then
             myFileName = FileOpenDialog1.FileName
-        End If
-
-        ' Cancelling the dialog still reloads the current file when a name was set earlier.
-        If myFileName <> "" Then
             LoadParameterFromDisk(1)
         End If
     End Sub

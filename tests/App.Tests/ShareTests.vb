@@ -109,6 +109,11 @@ Public Class ShareTests
 
             CType(t.Controls("fmVerP1"), ComboBox).SelectedValue = 1
             t.Controls("fmVerP2").Text = ""
+            ' Abbrechen lädt die Datei nicht neu, die Änderung bleibt.
+            OnDialog = Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+            m.mOpenfromDisk.PerformClick()
+            Assert.Equal("", t.Controls("fmVerP2").Text)
+            OnDialog = Sub(f) AnswerFileDialog(f, dir & "/variants.dat")
             m.mOpenfromDisk.PerformClick()
             Assert.Equal("Stainless steel", t.Controls("fmVerP1").Text)
             Assert.Equal("AB-4711", t.Controls("fmVerP2").Text)
