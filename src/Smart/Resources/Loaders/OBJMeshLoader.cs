@@ -19,13 +19,24 @@ namespace Smart.Resources.Loaders
 		public class OBJTokens : Tokens
 		{
 			/// <summary>
-			/// Tokens are split on newlines, so each token is one OBJ line and a trailing '\r'
-			/// stays attached to it.
+			/// Tokens are split on newlines, so each token is one OBJ line; Tokens has already
+			/// turned "\r\n" into "\n".
 			/// </summary>
 			public OBJTokens(Stream stream) :base(stream, new char[]{'\n'})
             {
 
             }
+
+			/// <summary>
+			/// Empty past the last line, so every check below is false at the end of the file.
+			/// </summary>
+			public new string CurrentToken
+			{
+				get
+				{
+					return this[Cursor] ?? "";
+				}
+			}
 
 			#region group command
             public bool CurrentIsGroup
@@ -167,6 +178,24 @@ namespace Smart.Resources.Loaders
 		public struct TriangleFace
 		{
 			public OBJMeshLoader.FaceVertex A, B, C;
+
+			/// <summary>
+			/// Reads "v/t/n v/t/n v/t/n"; an index left out, as in "1//1" or "1", is stored as -1.
+			/// </summary>
+			public TriangleFace(string source)
+			{
+				OBJMeshLoader.FaceVertex[] corners = new OBJMeshLoader.FaceVertex[3];
+				string[] token = source.Split(new char[]{' '}, StringSplitOptions.RemoveEmptyEntries);
+				for (int i=0; i<3; i++)
+				{
+					string[] index = (token[i]+"//").Split('/');
+					corners[i] = new OBJMeshLoader.FaceVertex(int.Parse(index[0]),
+						index[1] == "" ? 0 : int.Parse(index[1]), index[2] == "" ? 0 : int.Parse(index[2]));
+				}
+				A = corners[0];
+				B = corners[1];
+				C = corners[2];
+			}
 		}
 
 		private OBJMeshLoader()
@@ -176,8 +205,7 @@ namespace Smart.Resources.Loaders
 		
 		/// <summary>
 		/// Expects all "v" lines, then all "vt" lines, then all "vn" lines in contiguous blocks,
-		/// then groups. Interleaved blocks are cut short, and a file missing any block never leaves
-		/// its skip loop.
+		/// then groups. Interleaved blocks are cut short; a missing "vt" or "vn" block is skipped.
 		/// </summary>
 		public static Mesh LoadFromFile(string fullName)
 		{
@@ -198,8 +226,8 @@ namespace Smart.Resources.Loaders
 				tokens = new OBJTokens(file);
 
 			// Skip the preamble
-			while (!tokens.CurrentIsVertex)
-				tokens.Advance();
+			while (!tokens.CurrentIsVertex && tokens.Advance())
+				;
 
 			// First, cache vertex, texture coords and normals.
 			while (tokens.CurrentIsVertex)
@@ -207,16 +235,16 @@ namespace Smart.Resources.Loaders
 				vertices.Add(tokens.CurrentVertex);
 				tokens.Advance();
 			}
-			while (!tokens.CurrentIsTexCoord)
-				tokens.Advance();
+			while (!tokens.CurrentIsTexCoord && !tokens.CurrentIsNormal && !tokens.CurrentIsGroup && tokens.Advance())
+				;
 
 			while (tokens.CurrentIsTexCoord)
 			{
 				vertexTexCoords.Add(tokens.CurrentTexCoord);
 				tokens.Advance();
 			}
-			while (!tokens.CurrentIsNormal)
-				tokens.Advance();
+			while (!tokens.CurrentIsNormal && !tokens.CurrentIsGroup && tokens.Advance())
+				;
 			while (tokens.CurrentIsNormal)
 			{
 				vertexNormals.Add(tokens.CurrentNormal);
@@ -246,8 +274,8 @@ namespace Smart.Resources.Loaders
 						newSubMesh.MaterialName = tokens.CurrentMaterialName;
 					}
 
-					while (!tokens.CurrentIsFace)
-                        tokens.Advance();
+					while (!tokens.CurrentIsFace && !tokens.CurrentIsGroup && tokens.Advance())
+                        ;
 
 					// Skip other commands
 					int begin = triangleArr.Count;
@@ -278,14 +306,20 @@ namespace Smart.Resources.Loaders
 						vertexStream[strIndex+2] = vertices[face.C.VertexIndex];
 
 						//Set UVs
+						if (vertexTexCoords.Count > 0)
+						{
                         texCoordsStream[strIndex] = vertexTexCoords[face.A.TexCoordIndex];
                         texCoordsStream[strIndex+1] = vertexTexCoords[face.B.TexCoordIndex];
                         texCoordsStream[strIndex+2] = vertexTexCoords[face.C.TexCoordIndex];
+						}
 
 						//Set normals
+						if (vertexNormals.Count > 0)
+						{
                         normalsStream[strIndex] = vertexNormals[face.A.NormalIndex];
                         normalsStream[strIndex+1] = vertexNormals[face.B.NormalIndex];
                         normalsStream[strIndex+2] = vertexNormals[face.C.NormalIndex];
+						}
 
 						//Go to next triangle
 						strIndex += 3;
