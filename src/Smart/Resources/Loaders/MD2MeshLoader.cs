@@ -20,13 +20,14 @@ namespace Smart.Resources.Loaders
 
 		//The function converts an MD2_Vertex to Vector3
 		//coordinates and executes scaling
-		static private Microsoft.DirectX.Vector3 ConvertMD2Vertex(MD2_Vertex v, 
+		static private Microsoft.DirectX.Vector3 ConvertMD2Vertex(MD2_Vertex v, MD2_Frame frame,
 			float scaleFactor)
 		{
-			// Scales first, then rotates -90 degrees about X, turning the file's up axis into the
-			// engine's. With scale 1/20, a byte value of 200 becomes 10 units.
-			Microsoft.DirectX.Vector3 vertex = new Microsoft.DirectX.Vector3(v.X*scaleFactor,
-				v.Y*scaleFactor, v.Z*scaleFactor);
+			// Decodes the byte position with the frame's Scale and Translate, scales, then rotates
+			// -90 degrees about X, turning the file's up axis into the engine's. With frame scale 1,
+			// translate 0 and scale 1/20, a byte value of 200 becomes 10 units.
+			Microsoft.DirectX.Vector3 vertex = new Microsoft.DirectX.Vector3((v.X*frame.Scale[0]+frame.Translate[0])*scaleFactor,
+				(v.Y*frame.Scale[1]+frame.Translate[1])*scaleFactor, (v.Z*frame.Scale[2]+frame.Translate[2])*scaleFactor);
 			vertex.TransformCoordinate(Matrix.RotationX(-(float)(System.Math.PI/2.0)));
 			return vertex;
 		}
@@ -85,8 +86,7 @@ namespace Smart.Resources.Loaders
 			Smart.Graphics.VertexStreams.PositionStream vertexStream = (Smart.Graphics.VertexStreams.PositionStream)asb.CreateStream(typeof(Smart.Graphics.VertexStreams.PositionStream));
 			Smart.Graphics.VertexStreams.TexCoordStream texCoordsStream = (Smart.Graphics.VertexStreams.TexCoordStream)asb.CreateStream(typeof(Smart.Graphics.VertexStreams.TexCoordStream));
 
-			// Vertex bytes range from 0 to 255, so 1/20 puts positions in about 0 to 12.75 before
-			// rotation.
+			// Engine units per model unit, applied after the frame's Scale and Translate.
 			float scaleFactor=1.0f/20.0f;
 
 			// Reused per triangle to avoid allocating new arrays on every iteration.
@@ -107,11 +107,9 @@ namespace Smart.Resources.Loaders
 
 				//attach three points to the array of points of triangle grids
 
-				vertexStream[i * 3] = ConvertMD2Vertex(vs[0], scaleFactor);
-				// The frame's Scale and Translate are never applied; only raw byte coordinates are
-				// used.
-				vertexStream[i * 3 + 1] = ConvertMD2Vertex(vs[1], scaleFactor);
-				vertexStream[i * 3 + 2] = ConvertMD2Vertex(vs[2], scaleFactor);
+				vertexStream[i * 3] = ConvertMD2Vertex(vs[0], frame, scaleFactor);
+				vertexStream[i * 3 + 1] = ConvertMD2Vertex(vs[1], frame, scaleFactor);
+				vertexStream[i * 3 + 2] = ConvertMD2Vertex(vs[2], frame, scaleFactor);
 
 				//attach texture coordinates to the array of tex coords                
 				texCoordsStream[i * 3] = new Vector2((float)t2[0].S/(float)header.SkinWidth,
