@@ -200,14 +200,16 @@ namespace Smart.SceneGraph
 				// normalizing yields an unusable right vector for that billboard.
 				rightApper.Normalize();
 
+				// A billboard created with its own size keeps it; the others use the group's default.
+				float width=billboard.haveOwnSize ? billboard.Width : this.defaultWidth;
+				float height=billboard.haveOwnSize ? billboard.Height : this.defaultHeight;
+
 				// The lock point shifts the quad centre away from the billboard position in units
-				// of the default size; with height 2 and vertLockPoint 0.5 the centre drops 1 unit
+				// of the quad's size; with height 2 and vertLockPoint 0.5 the centre drops 1 unit
 				// along up.
-				pos=billboard.Position-Vector3.Multiply(upUnit,vertLockPoint*defaultHeight)-Vector3.Multiply(rightApper,horLockPoint*defaultWidth);
+				pos=billboard.Position-Vector3.Multiply(upUnit,vertLockPoint*height)-Vector3.Multiply(rightApper,horLockPoint*width);
 				
-				// Every quad uses the group's default width and height, not any size given at
-				// creation.
-				WriteStream(gsPos,gsTex,gsIndex,pos,this.upUnit,rightApper,this.defaultWidth,this.defaultHeight);
+				WriteStream(gsPos,gsTex,gsIndex,pos,this.upUnit,rightApper,width,height);
 			}
 
 			posStream.Buffer.Unlock();
