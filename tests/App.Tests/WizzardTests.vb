@@ -70,9 +70,12 @@ Public Class WizzardTests
                                                  Click(wz, "SetElSerie")
                                                  wz.fmFabNrL.Text = "12A45"
                                                  Click(wz, "SetFabNo")
+                                                 wz.fmElCodeL.Text = "7Z"
+                                                 wz.fmElCodeH.Text = "1"
+                                                 Click(wz, "SetElCode")
                                              End Sub)
-            Assert.Equal({"Error", "Error"}, {w.StateElSerie.Text, w.StateFabNo.Text})
-            Assert.Equal({0, 12345}, {act.Parameter(48), act.Parameter(20)})
+            Assert.Equal({"Error", "Error", "Error"}, {w.StateElSerie.Text, w.StateFabNo.Text, w.StateElCode.Text})
+            Assert.Equal({0, 12345, 0}, {act.Parameter(48), act.Parameter(20), act.Parameter(29)})
         End Using
     End Sub
 
